@@ -1,0 +1,79 @@
+Imports PdfSharp.Pdf
+Imports PdfSharp.Drawing
+Imports PdfSharp.Fonts
+Imports System.IO
+Module PDF
+    Public FilTemp As String = Environment.GetEnvironmentVariable("temp") & "\imm.gif"
+
+    Public Sub CreaPDF(ByVal Nome As String)
+        Dim document As New PdfDocument()
+        Dim page As New PdfPage()
+        Dim data As String
+        document.Pages.Add(page)
+
+        ' FilTemp must already hold the captured image before this is called.
+        Dim image As XImage = XImage.FromFile(FilTemp)
+        Dim gfx
+        Using image
+            ' At 72 dpi
+            page.Width = (image.Width * 72) / image.HorizontalResolution
+            page.Height = (image.Height * 72) / image.HorizontalResolution
+            gfx = XGraphics.FromPdfPage(page)
+            gfx.DrawImage(image, 0, 0, page.Width, page.Height)
+        End Using
+
+        data = Mid(Now.ToString, 1, 10)
+        data = data.Replace("/", "-")
+
+        MsgBox(Nome)
+        Dim Ap As New SaveFileDialog()
+
+        Ap.FileName = Nome
+
+        Ap.InitialDirectory = CartellaDoc
+        Ap.Filter = "PDF File|*.pdf"
+        MsgBox(1)
+        Dim res As DialogResult
+        res = Ap.ShowDialog
+        ' The PDF is written only on OK. Cancelling discards it.
+        If res.Equals(DialogResult.OK) Then
+            document.Save(Ap.FileName)
+            document.Close()
+        End If
+        image.Dispose()
+    End Sub
+    Public Sub CreaDiplomaPDF(ByVal Nomi As String)
+        Dim document As New PdfDocument()
+        Dim page As New PdfPage()
+        Dim Immagine As XImage
+        Dim data As String
+        document.Pages.Add(page)
+        Immagine = XImage.FromFile(FilTemp)
+
+        Using image = XImage.FromFile(FilTemp)
+            ' At 72 dpi
+            page.Width = (image.Width * 72) / image.HorizontalResolution
+            page.Height = (image.Height * 72) / image.HorizontalResolution
+            Dim gfx = XGraphics.FromPdfPage(page)
+            gfx.DrawImage(image, 0, 0, page.Width, page.Height)
+        End Using
+
+        data = Mid(Now.ToString, 1, 10)
+        data = data.Replace("/", "-")
+        Dim Ap As New SaveFileDialog()
+
+        Ap.FileName = "Diploma di " & Nomi
+        Ap.InitialDirectory = ""
+        Ap.Filter = "PDF File|*.pdf"
+        Dim res As DialogResult
+        res = Ap.ShowDialog
+        If res.Equals(DialogResult.OK) Then
+            document.Save(Ap.FileName)
+            document.Close()
+            ' Opens the saved file with the default PDF viewer.
+            Dim p As Process = Process.Start(Ap.FileName)
+        End If
+        Immagine.Dispose()
+    End Sub
+
+End Module
