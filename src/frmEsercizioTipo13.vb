@@ -365,6 +365,15 @@ Public Class frmEsercizioTipo13
         End If
     End Sub
 
+    Private Sub P1_MouseDown(sender As Object, e As System.Windows.Forms.MouseEventArgs)
+        IsThePenDown = True
+        inizio.X = e.X
+        inizio.Y = e.Y
+        fine = inizio
+        W = 0
+        H = 0
+    End Sub
+
     Private Sub P1_MouseUp(sender As Object, e As System.Windows.Forms.MouseEventArgs) Handles P1.MouseUp
         IsThePenDown = False
     End Sub

@@ -313,76 +313,8 @@ Public Class frmEsercizioTipoR0
         Seguente()
     End Sub
     Sub Seguente()
-        ' The limit of 20 matches the C1 to C20 progress boxes. Past it, the student returns to
-        ' the menu.
-        If NumEsercizio < 20 Then
-            NumEsercizio = NumEsercizio + 1
-            Dim x As Integer = 0
-            esercizio = ObCorto(Obiett) & NumEsercizio
-            x = TrovaTipo(esercizio)
-            Select Case x
-                Case 1
-                    Me.Close()
-                    frmEsercizioTipo02.Show()
-                Case 2
-                    Me.Close()
-                    frmEsercizioTipo02.Show()
-                Case 3
-                    Me.Close()
-                    frmEsercizioTipo03.Show()
-                Case 4
-                    Me.Close()
-                    frmEsercizioTipoR1.Show()
-                Case 5
-                    Me.Close()
-                    frmEsercizioTipoRV.Show()
-                Case 6
-                    Me.Close()
-                    frmEsercizioTipo06.Show()
-                Case 7
-                    Me.Close()
-                    frmEsercizioTipo07.Show()
-                Case 9
-                    Me.Close()
-                    frmEsercizioTipo09.Show()
-                Case 10
-                    Me.Close()
-                    frmEsercizioTipo10.Show()
-                Case 11
-                    Me.Close()
-                    frmEserciziotipoMM.Show()
-                Case 12
-                    Me.Close()
-                    frmEsercizioTipo12.Show()
-                Case 13
-                    Me.Close()
-                    frmEsercizioTipo13.Show()
-                Case 15
-                    frmEsercizioTipo15.Show()
-                    Me.Close()
-                Case 16
-                    frmEsercizioTipoR2.Show()
-                    Me.Close()
-                Case 17
-                    frmEsercizioTipoR3.Show()
-                    Me.Close()
-                Case 18
-                    frmEsercizioTipoR4.Show()
-                    Me.Close()
-                ' Type 19 reloads this same form in place, so attempts must be reset here because
-                ' Load does not run again.
-                Case 19
-                    tentativi = 0
-                    Init()
-                ' Types without a case, such as 8 and 14, go back to the menu.
-                Case Else
-                    Me.Close()
-                    frmMenu.Show()
-            End Select
-        Else
-            Me.Close()
-            frmMenu.Show()
-        End If
+        ' The chain of exercises, type 19 included, is basSeguente's: past the 20th the menu opens.
+        ScegliEsercizio(Me)
     End Sub
 
     Private Sub cmdImpostazioni_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImpostazioni.Click

@@ -10,8 +10,8 @@ Public Class frmGestione
     End Sub
 
     Private Sub frmGestione_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        ' With ControlBox off, ESCI is the only way out, and closing always brings back frmLogin.
-        frmLogin.Show()
+        ' With ControlBox off, ESCI is the only way out, and closing always brings back frmPW.
+        frmPW.Show()
         sfondo.Visible = False
     End Sub
 

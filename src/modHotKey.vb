@@ -4,11 +4,17 @@ Module modHotKey
     ''' Returns zero when registration fails, for example when the same key combination is already
     ''' registered elsewhere.
     ''' </summary>
-    Public Declare Function RegisterHotKey Lib "user32" (ByVal hwnd As IntPtr, ByVal id As Integer, _
+    Public Function RegisterHotKey(ByVal hwnd As IntPtr, ByVal id As Integer, _
           ByVal fsModifiers As Integer, ByVal vk As Integer) As Integer
+        ' There are no system-wide hot keys here: registration fails, and the forms' buttons
+        ' do the same work.
+        Return 0
+    End Function
 
-    Public Declare Function UnregisterHotKey Lib "user32" (ByVal hwnd As IntPtr, _
+    Public Function UnregisterHotKey(ByVal hwnd As IntPtr, _
           ByVal id As Integer) As Integer
+        Return 0
+    End Function
 
     '   The fsModifiers parameter can be a combination of these
     Public Const MOD_ALT = &H1
@@ -26,7 +32,9 @@ Module modHotKey
     Public Declare Function BringWindowToTop Lib "User32" Alias "BringWindowToTop" (ByVal hwnd As IntPtr) As IntPtr
     Public Declare Function GetForegroundWindow Lib "User32" Alias "GetForegroundWindow" () As IntPtr
 
-    Public Declare Sub Sleep Lib "kernel32" (ByVal dwMilliseconds As Integer)
+    Public Sub Sleep(ByVal dwMilliseconds As Integer)
+        Threading.Thread.Sleep(dwMilliseconds)
+    End Sub
 
     Public Declare Function GetWindowThreadProcessId Lib "user32.dll" (ByVal hwnd As IntPtr, ByRef lpdwProcessID As Integer) As Integer
 

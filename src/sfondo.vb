@@ -1,0 +1,6 @@
+''' <summary>
+''' The full-screen background behind the menu and the exercises.
+''' </summary>
+Public Class sfondo
+
+End Class
