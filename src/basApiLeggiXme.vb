@@ -2,9 +2,11 @@ Imports System.IO
 
 Module basApiLeggiXme
     ''' <summary>
-    ''' The program folder, without a trailing separator.
+    ''' The program folder, without a trailing separator, written with backslashes like every path
+    ''' that the program builds from it (MONO_IOMAP maps them back elsewhere). The data folders sit
+    ''' beside it, one level up.
     ''' </summary>
-    Public Percorso As String = My.Application.Info.DirectoryPath
+    Public Percorso As String = My.Application.Info.DirectoryPath.Replace("/"c, "\"c)
     Public NomeVocePrincipale As String = ""
     Public NomeFontPredefinito As String = "Verdana"
     Public MisuraFontPredefinito As Single = 14
