@@ -11,7 +11,25 @@ Module Colori
     Private Const SB_LINELEFT As Integer = 0
     Private Const SB_LINERIGHT As Integer = 1
 
-    Private Declare Function SendMessage Lib "user32.dll" Alias "SendMessageA" (ByVal winHandle As Int32, ByVal wMsg As Int32, ByVal wParam As Int32, ByVal lParam As Int32) As Int32
+    ''' <summary>
+    ''' What user32's SendMessage did here, in managed code (user32 is not there under Mono): for
+    ''' WM_VSCROLL the text box scrolls a line up or down, the caret moving to the line that comes
+    ''' into view. Other messages do nothing.
+    ''' </summary>
+    Private Function SendMessage(ByVal winHandle As Int32, ByVal wMsg As Int32, ByVal wParam As Int32, ByVal lParam As Int32) As Int32
+        Dim tb As TextBoxBase = TryCast(Control.FromHandle(New IntPtr(winHandle)), TextBoxBase)
+        If tb Is Nothing OrElse wMsg <> WM_VSCROLL Then Return 0
+        Dim riga As Integer
+        If wParam = SB_LINEUP Then
+            riga = tb.GetLineFromCharIndex(tb.GetCharIndexFromPosition(New Point(1, 1))) - 1
+        Else
+            riga = tb.GetLineFromCharIndex(tb.GetCharIndexFromPosition(New Point(1, tb.ClientSize.Height - 1))) + 1
+        End If
+        If riga < 0 OrElse riga > tb.GetLineFromCharIndex(tb.TextLength) Then Return 0
+        tb.Select(tb.GetFirstCharIndexFromLine(riga), 0)
+        tb.ScrollToCaret()
+        Return 0
+    End Function
 
     Public Sub ScrollDown(ByVal hw As Int32)
         SendMessage(hw, WM_VSCROLL, SB_LINEDOWN, 0&)

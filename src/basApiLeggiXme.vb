@@ -30,10 +30,10 @@ Module basApiLeggiXme
 
     ''' <summary>
     ''' The mind-map program that CreaLaMappa hands the outline to: MindMaple.exe beside this
-    ''' program, or "" when it is not there.
+    ''' program, or "" when it is not there. The path is a real one, for Process.Start.
     ''' </summary>
     Public Function MindMaple() As String
-        Dim p As String = Percorso & "\MindMaple.exe"
+        Dim p As String = (Percorso & "\MindMaple.exe").Replace("\"c, Path.DirectorySeparatorChar)
         If File.Exists(p) Then Return p
         Return ""
     End Function

@@ -855,7 +855,7 @@ Public Class frmEserciziotipoMM
             ' the start of the line, so only arrows mark the level.
             Case Keys.Tab
                 'Per inserire la Freccia
-                SendKeys.SendWait("{HOME}")
+                RTB.SelectionStart = RTB.GetFirstCharIndexOfCurrentLine()
                 Dim posti As Integer
                 posti = RTB.SelectionStart
                 RTB.SelectionLength = 0
@@ -1101,12 +1101,15 @@ Public Class frmEserciziotipoMM
 
             Try
                 righ3(r) = righ3(r).Replace(vbCr, "")
-
+            Catch ex As Exception
+            End Try
+            ' A solution line missing from the student's outline makes it wrong.
+            Try
                 If UCase(Trim(righ1(r))) <> UCase(Trim(righ2(r))) Then
                     corr = False
                 End If
             Catch ex As Exception
-
+                corr = False
             End Try
 
         Next
@@ -1162,7 +1165,7 @@ Public Class frmEserciziotipoMM
 
     Private Sub btnFreccia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnFreccia.Click
         RTB.Focus()
-        SendKeys.SendWait("{HOME}")
+        RTB.SelectionStart = RTB.GetFirstCharIndexOfCurrentLine()
         Dim posti As Integer
         posti = RTB.SelectionStart
         RTB.SelectionLength = 0
@@ -1378,7 +1381,7 @@ Public Class frmEserciziotipoMM
 
     Private Sub ToolStripButton2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles ToolStripButton2.Click
         RTB.Focus()
-        SendKeys.SendWait("{HOME}")
+        RTB.SelectionStart = RTB.GetFirstCharIndexOfCurrentLine()
         RTB.SelectionLength = 4
         ' Removes one arrow, and only if the line starts with it. Otherwise the caret is just left
         ' at the start of the line.
