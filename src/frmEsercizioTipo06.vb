@@ -75,6 +75,7 @@ Public Class frmEsercizioTipo06
         Me.Label2.BackColor = Color.White
         Me.Label3.BackColor = Color.White
         Me.Label4.BackColor = Color.White
+        Label1.Tag = 0 : Label2.Tag = 0 : Label3.Tag = 0 : Label4.Tag = 0
         Call Mescola()
         Call RiempiSchema()
     End Sub

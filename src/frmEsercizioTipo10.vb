@@ -134,11 +134,11 @@ Public Class frmEsercizioTipo10
         p = CInt(Label3a.Tag) + 2
         If p \ 3 > 1 Then rip = False
         p = CInt(Label1b.Tag) + 2
-        If p \ 3 > 2 Then rip = False
+        If p \ 3 < 2 Then rip = False
         p = CInt(Label2b.Tag) + 2
-        If p \ 3 > 2 Then rip = False
+        If p \ 3 < 2 Then rip = False
         p = CInt(Label3b.Tag) + 2
-        If p \ 3 > 2 Then rip = False
+        If p \ 3 < 2 Then rip = False
         ' The attempt is counted before branching, so the letter stored below includes this try.
         tentativi = tentativi + 1
         If rip = True Then
@@ -163,10 +163,10 @@ Public Class frmEsercizioTipo10
         btnControlla.Visible = False
         Segnala("Osserva bene la risposta corretta, poi prosegui.")
         P1.Location = Label1a.Location
-        P2.Location = Label1b.Location
-        P3.Location = Label2a.Location
-        P4.Location = Label2b.Location
-        P5.Location = Label3a.Location
+        P2.Location = Label2a.Location
+        P3.Location = Label3a.Location
+        P4.Location = Label1b.Location
+        P5.Location = Label2b.Location
         P6.Location = Label3b.Location
         ' A revealed solution stores one more than the allowed attempts, e.g. MaxTentativi 3 gives
         ' "D".
