@@ -215,6 +215,9 @@ Public Class frmEsercizioTipo07
     End Sub
 
     Private Sub P1_MouseLeave(ByVal sender As Object, ByVal e As System.EventArgs) Handles P1.MouseLeave, P2.MouseLeave, P3.MouseLeave, P4.MouseLeave
+        ' Under Mono a new border recreates the picture's window, which raises a leave while the
+        ' pointer is still inside: that one is ignored, or enter and leave would loop for ever.
+        If sender.ClientRectangle.Contains(sender.PointToClient(Cursor.Position)) Then Exit Sub
         sender.BorderStyle = BorderStyle.Fixed3D
     End Sub
     Sub Mescola()
