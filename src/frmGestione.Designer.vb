@@ -30,6 +30,9 @@ Partial Class frmGestione
         Me.btnSpostaInArchivio = New System.Windows.Forms.Button()
         Me.btnArchivio = New System.Windows.Forms.Button()
         Me.btnMostra = New System.Windows.Forms.Button()
+        Me.btnNuovo = New System.Windows.Forms.Button()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me.btnPDF = New System.Windows.Forms.Button()
         Me.SuspendLayout()
         '
         'Button7
@@ -135,13 +138,64 @@ Partial Class frmGestione
         Me.btnMostra.Text = "Mostra"
         Me.btnMostra.UseVisualStyleBackColor = False
         '
+        'btnNuovo
+        '
+        Me.btnNuovo.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.btnNuovo.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnNuovo.FlatAppearance.BorderSize = 0
+        Me.btnNuovo.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.btnNuovo.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnNuovo.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnNuovo.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.btnNuovo.Location = New System.Drawing.Point(620, 81)
+        Me.btnNuovo.Name = "btnNuovo"
+        Me.btnNuovo.Size = New System.Drawing.Size(191, 35)
+        Me.btnNuovo.TabIndex = 19
+        Me.btnNuovo.Text = "Nuovo Alunno"
+        Me.btnNuovo.UseVisualStyleBackColor = False
+        '
+        'Button1
+        '
+        Me.Button1.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Button1.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.Button1.FlatAppearance.BorderSize = 0
+        Me.Button1.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button1.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.Button1.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.Button1.Location = New System.Drawing.Point(620, 139)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(191, 35)
+        Me.Button1.TabIndex = 20
+        Me.Button1.Text = "Diploma"
+        Me.Button1.UseVisualStyleBackColor = False
+        '
+        'btnPDF
+        '
+        Me.btnPDF.BackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(224, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.btnPDF.Cursor = System.Windows.Forms.Cursors.Hand
+        Me.btnPDF.FlatAppearance.BorderSize = 0
+        Me.btnPDF.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(192, Byte), Integer), CType(CType(192, Byte), Integer))
+        Me.btnPDF.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.btnPDF.Font = New System.Drawing.Font("Microsoft Sans Serif", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.btnPDF.ForeColor = System.Drawing.Color.FromArgb(CType(CType(64, Byte), Integer), CType(CType(0, Byte), Integer), CType(CType(64, Byte), Integer))
+        Me.btnPDF.Location = New System.Drawing.Point(620, 199)
+        Me.btnPDF.Name = "btnPDF"
+        Me.btnPDF.Size = New System.Drawing.Size(191, 35)
+        Me.btnPDF.TabIndex = 21
+        Me.btnPDF.Text = "Statistiche Classe"
+        Me.btnPDF.UseVisualStyleBackColor = False
+        '
         'frmGestione
         '
         Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
         Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
         Me.BackColor = System.Drawing.Color.LightSalmon
-        Me.ClientSize = New System.Drawing.Size(638, 444)
+        Me.ClientSize = New System.Drawing.Size(850, 444)
         Me.ControlBox = False
+        Me.Controls.Add(Me.btnPDF)
+        Me.Controls.Add(Me.Button1)
+        Me.Controls.Add(Me.btnNuovo)
         Me.Controls.Add(Me.btnMostra)
         Me.Controls.Add(Me.btnArchivio)
         Me.Controls.Add(Me.btnSpostaInArchivio)
@@ -164,4 +218,7 @@ Partial Class frmGestione
     Friend WithEvents btnSpostaInArchivio As System.Windows.Forms.Button
     Friend WithEvents btnArchivio As System.Windows.Forms.Button
     Friend WithEvents btnMostra As System.Windows.Forms.Button
+    Friend WithEvents btnNuovo As System.Windows.Forms.Button
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents btnPDF As System.Windows.Forms.Button
 End Class

@@ -168,10 +168,22 @@ Public Class frmGestione
 
     End Sub
 
-    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs)
+    Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
         ' Apre la Form frmDataLuogo per l'inserimento di anagrafica, data, luogo e diario 
+        ' The list holds file names ("Rossi Anna_3B=ABC"): the diploma takes the name before "=".
+        If cbNomi.SelectedIndex < 0 Then Exit Sub
+        NomeAlunno = Split(cbNomi.SelectedItem.ToString, "=")(0)
         If NomeAlunno <> "" Then frmDataLuogo.ShowDialog()
 
+    End Sub
+
+    Private Sub btnNuovo_Click(sender As Object, e As EventArgs) Handles btnNuovo.Click
+        frmNuovoAlunno.ShowDialog()
+        RiempiElenco()
+    End Sub
+
+    Private Sub btnPDF_Click(sender As Object, e As EventArgs) Handles btnPDF.Click
+        frmPDF.ShowDialog()
     End Sub
 
     Private Sub btnArchivio_Click(sender As Object, e As EventArgs) Handles btnArchivio.Click
