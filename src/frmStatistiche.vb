@@ -25,12 +25,14 @@ Public Class frmStatistiche
         Next
         dgRisultati.Columns.Add("Fatti", "FATTI")
         For I As Integer = 1 To 5
-            ' ANALIZZA gives 21 fields of three characters: the 20 exercises, then the last done.
+            ' ANALIZZA gives the 20 exercises in fields of three characters, then the last done.
             Dim campi As String = frmGestione.ANALIZZA(righe(I))
             Dim riga As New List(Of Object) From {Obiettivo(I)}
-            For k As Integer = 0 To 20
+            For k As Integer = 0 To 19
                 riga.Add(Trim(Mid(campi, k * 3 + 1, 3)))
             Next
+            ' The last done takes four characters from 10 on ("  20").
+            riga.Add(Trim(Mid(campi, 61)))
             dgRisultati.Rows.Add(riga.ToArray())
         Next
     End Sub
