@@ -3,7 +3,10 @@ Imports PdfSharp.Drawing
 Imports PdfSharp.Fonts
 Imports System.IO
 Module PDF
-    Public FilTemp As String = Environment.GetEnvironmentVariable("temp") & "\imm.gif"
+    ' GDI+ writes the picture itself, outside MONO_IOMAP, so the path takes the system's separator.
+    ' PDFsharp reads no GIF under Mono (1.50 refuses the short palette of Mono's indexed bitmaps,
+    ' 6.x has no GIF reader), so the forms save the picture as PNG.
+    Public FilTemp As String = Environment.GetEnvironmentVariable("temp") & Path.DirectorySeparatorChar & "imm.png"
 
     Public Sub CreaPDF(ByVal Nome As String)
         Dim document As New PdfDocument()
@@ -25,14 +28,12 @@ Module PDF
         data = Mid(Now.ToString, 1, 10)
         data = data.Replace("/", "-")
 
-        MsgBox(Nome)
         Dim Ap As New SaveFileDialog()
 
         Ap.FileName = Nome
 
         Ap.InitialDirectory = CartellaDoc
         Ap.Filter = "PDF File|*.pdf"
-        MsgBox(1)
         Dim res As DialogResult
         res = Ap.ShowDialog
         ' The PDF is written only on OK. Cancelling discards it.
@@ -70,8 +71,12 @@ Module PDF
         If res.Equals(DialogResult.OK) Then
             document.Save(Ap.FileName)
             document.Close()
-            ' Opens the saved file with the default PDF viewer.
-            Dim p As Process = Process.Start(Ap.FileName)
+            ' Opens the saved file with the default PDF viewer. Mono opens no document by its type
+            ' (it throws), and the PDF is saved all the same.
+            Try
+                Dim p As Process = Process.Start(Ap.FileName)
+            Catch ex As System.ComponentModel.Win32Exception
+            End Try
         End If
         Immagine.Dispose()
     End Sub

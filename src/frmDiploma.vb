@@ -128,7 +128,8 @@ Public Class frmDiploma
     End Sub
 
     Public Sub SalvaGifTemp()
-        PB.Image.Save(FilTemp, System.Drawing.Imaging.ImageFormat.Gif)
+        ' PNG, since PDFsharp reads no GIF under Mono (see FilTemp).
+        PB.Image.Save(FilTemp, System.Drawing.Imaging.ImageFormat.Png)
     End Sub
 
     Private Sub Button4_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button4.Click
