@@ -85,8 +85,7 @@ Partial Class frmPDF
         Me.Panel1.SuspendLayout()
         Me.Panel0.SuspendLayout()
         Me.Panel3.SuspendLayout()
-        CType(Me.ChartLet, System.ComponentModel.ISupportInitialize).BeginInit()
-        CType(Me.Chart2, System.ComponentModel.ISupportInitialize).BeginInit()
+        ' Mono's Chart has no BeginInit/EndInit (they throw), so the two charts are set up without them.
         Me.SuspendLayout()
         '
         'DataGridView1
@@ -128,7 +127,6 @@ Partial Class frmPDF
         Me.DataGridView1.RowsDefaultCellStyle = DataGridViewCellStyle20
         Me.DataGridView1.RowTemplate.Height = 21
         Me.DataGridView1.ScrollBars = System.Windows.Forms.ScrollBars.None
-        Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullColumnSelect
         Me.DataGridView1.Size = New System.Drawing.Size(1037, 166)
         Me.DataGridView1.TabIndex = 0
         '
@@ -303,6 +301,8 @@ Partial Class frmPDF
         Me.d20.Name = "d20"
         Me.d20.SortMode = System.Windows.Forms.DataGridViewColumnSortMode.NotSortable
         Me.d20.Width = 50
+        ' Set once the columns are NotSortable: Mono checks them at once, not at EndInit.
+        Me.DataGridView1.SelectionMode = System.Windows.Forms.DataGridViewSelectionMode.FullColumnSelect
         '
         'Button4
         '
@@ -582,8 +582,6 @@ Partial Class frmPDF
         Me.Panel0.ResumeLayout(False)
         Me.Panel3.ResumeLayout(False)
         Me.Panel3.PerformLayout()
-        CType(Me.ChartLet, System.ComponentModel.ISupportInitialize).EndInit()
-        CType(Me.Chart2, System.ComponentModel.ISupportInitialize).EndInit()
         Me.ResumeLayout(False)
         Me.PerformLayout()
 

@@ -78,6 +78,7 @@ Public Class frmPDF
     Private Sub Form1_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
         Me.Icon = frmPW.Icon
+        InitFasce()
 
         If Me.Width > Screen.PrimaryScreen.Bounds.Width Or Me.Height > Screen.PrimaryScreen.Bounds.Height Then
             Me.WindowState = FormWindowState.Maximized
@@ -281,12 +282,12 @@ Public Class frmPDF
 
         Dim rect As New Rectangle(0, 0, pnlw, pnlh)
 
-        MsgBox(pnlw & " " & pnlh)
-
         Try
 
-            ' If drawing fails the error is swallowed and the blank bitmap is returned.
-            Panel0.DrawToBitmap(bmp, rect)
+            ' If drawing fails the error is swallowed and the blank bitmap is returned. Mono's
+            ' DrawToBitmap leaves out the controls on the panel, so the panel is copied from the
+            ' screen, where the form shows it.
+            Graphics.FromImage(bmp).CopyFromScreen(Panel0.PointToScreen(rect.Location), rect.Location, rect.Size)
 
         Catch ex As Exception
 
@@ -367,7 +368,8 @@ Public Class frmPDF
 
     Sub SalvaGifTemp()
 
-        GetFormImage.Save(FilTemp, System.Drawing.Imaging.ImageFormat.Gif)
+        ' PNG, since PDFsharp reads no GIF under Mono (see FilTemp).
+        GetFormImage.Save(FilTemp, System.Drawing.Imaging.ImageFormat.Png)
 
     End Sub
 
@@ -505,6 +507,8 @@ Public Class frmPDF
         ' Pupil data must be loaded before the charts are drawn, because the charts read Fascia
         ' and DaIncludere.
         LeggiTuttiIDati()
+        PopolaGriglia()
+        txtAlunni.Text = NumParziale & " SU " & NA
         CreaGrafici()
 
     End Sub
@@ -755,8 +759,6 @@ Public Class frmPDF
         Dim Tot(100) As Single
         Dim TOT1 As Long = 0
 
-        MsgBox(NumParziale)
-
         With Chart2  ' imposta figura
 
             .Legends.Clear()
@@ -849,7 +851,8 @@ Public Class frmPDF
 
         Dim n, N1 As Integer
 
-        PercorsoProgramma = My.Application.Info.DirectoryPath
+        ' The program folder in backslash form, as the lines below expect (Mono's own has none).
+        PercorsoProgramma = basApiLeggiXme.Percorso
         n = InStrRev(PercorsoProgramma, "\")
         ' The csv folder sits beside the program folder, so a program in X\bin gives X\csv. A path
         ' without a backslash makes n zero, and Mid then throws.
@@ -939,6 +942,7 @@ Public Class frmPDF
         Dim nAlunno As Integer
 
         ReDim RisInd(100, 0)
+        ReDim Fascia(100, 0)
 
         CreaElenco()
 
@@ -950,6 +954,8 @@ Public Class frmPDF
 
         NumParziale = NA
         ReDim DaIncludere(NA)
+        ' The counts of the bands, and DaIncludere, for the pupils just read.
+        ContaTutte()
 
 
     End Sub
@@ -979,7 +985,7 @@ Public Class frmPDF
         Ctr = 0
         cont2 = 0
 
-        For cont As Integer = 1 To 4
+        For cont As Integer = 1 To 5
             For NumFas = 1 To 20
                 cont2 += 1
                 ' Each character maps to a value: "A" gives 1 and "E" gives 5. Codes above 96 turn
@@ -989,18 +995,26 @@ Public Class frmPDF
                 If ValRit > 32 Then ValRit = -(ValRit - 32)
 
                 RisInd(cont2, N) = ValRit
+                ' The band is the one whose FASCE value the result has (0, no band, for the rest).
+                For NumBanda As Integer = 1 To 6
+                    If FASCE(NumBanda) = ValRit Then Fascia(cont2, N) = NumBanda
+                Next
             Next
         Next
 
     End Sub
 
     ''' <summary>
-    ''' Only Sesso changes here; the counts change the next time ContaTutte runs.
+    ''' Sesso changes, then the counts are made again and shown.
     ''' </summary>
     Private Sub rbTutti_CheckedChanged(sender As System.Object, e As System.EventArgs) Handles rbTutti.CheckedChanged, rbFemmine.CheckedChanged, rbMaschi.CheckedChanged
         If rbTutti.Checked Then Sesso = 0
         If rbFemmine.Checked Then Sesso = 1
         If rbMaschi.Checked Then Sesso = 2
+        ContaTutte()
+        PopolaGriglia()
+        txtAlunni.Text = NumParziale & " SU " & NA
+        CreaGrafici()
     End Sub
 
     Private Sub Panel0_Paint(sender As System.Object, e As System.Windows.Forms.PaintEventArgs) Handles Panel0.Paint
