@@ -11,10 +11,22 @@ Public Class frmCredits
         Dim y As Integer
     End Structure
 
-    Public Declare Function SendMessage Lib "user32.dll" Alias "SendMessageA" (ByVal hWnd As IntPtr, _
+    ''' <summary>
+    ''' Mono has no user32 (its SendMessage only prints the call): the two messages used here are
+    ''' done on the RichTextBox itself, whose vertical scroll bar (Mono's own field) holds the
+    ''' scroll offset, its Maximum the height of the text. As in Windows, a position past the end
+    ''' stops at the last one.
+    ''' </summary>
+    Public Function SendMessage(ByVal hWnd As IntPtr, _
                                                     ByVal msg As Integer, _
                                                     ByVal wParam As Integer, _
                                                     ByRef lParam As POINT) As Integer
+        Dim casella As Control = Control.FromHandle(hWnd)
+        Dim barra As ScrollBar = GetType(TextBoxBase).GetField("vscroll", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).GetValue(casella)
+        If msg = EM_GETSCROLLPOS Then lParam.y = barra.Value
+        If msg = EM_SETSCROLLPOS Then barra.Value = Math.Max(0, Math.Min(lParam.y, barra.Maximum - casella.ClientSize.Height))
+        Return 1
+    End Function
 
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         Dim P As New POINT
