@@ -203,19 +203,11 @@ Public Class DocenteTests
         UnaPaginaConImmagine(pdf.Replace("\"c, "/"c))
     End Sub
 
-    ''' <summary>As the teacher's login leaves it.</summary>
-    Private Sub DocenteAutenticato()
-        ' modHotKey's initializer reads this variable, which Mono does not set (login area).
-        If Environment.GetEnvironmentVariable("PROCESSOR_ARCHITECTURE") Is Nothing Then Environment.SetEnvironmentVariable("PROCESSOR_ARCHITECTURE", "AMD64")
-        Dim imposta As Action = Sub() blnAutenticato = 1
-        imposta()
-    End Sub
-
     <Fact>
     Public Sub DiplomaConNomeDataLuogoSalvatoInPdf()
         NuovaCartella()
         ScriviAlunno(CartellaDati, "Rossi Anna_3B=ABC", "FJA")
-        DocenteAutenticato()
+        blnAutenticato = 1
         Dim g As New frmGestione
         g.Show()
         g.cbNomi.SelectedIndex = 0
