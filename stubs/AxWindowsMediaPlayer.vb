@@ -3,6 +3,7 @@
 Namespace AxWMPLib
     Public Class AxWindowsMediaPlayer
         Inherits Label
+        Implements System.ComponentModel.ISupportInitialize
 
         Private _url As String = ""
 
@@ -25,6 +26,13 @@ Namespace AxWMPLib
 
         Public Sub close()
             URL = ""
+        End Sub
+
+        ''' <summary>The designer brackets the control's set-up with these, as for every ActiveX control.</summary>
+        Public Sub BeginInit() Implements System.ComponentModel.ISupportInitialize.BeginInit
+        End Sub
+
+        Public Sub EndInit() Implements System.ComponentModel.ISupportInitialize.EndInit
         End Sub
     End Class
 End Namespace
