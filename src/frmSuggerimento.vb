@@ -10,9 +10,9 @@ Public Class frmSuggerimento
 
     Private Sub frmSuggerimento_FormClosing(sender As Object, e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
         FermaVoce()
-        ' The voice always stops, but the score changes only if the seconds counter has advanced
-        ' by durata (11) since loading.
-        If Now.Second - secon < durata Then Exit Sub
+        ' The voice always stops, but the score changes only if durata (11) seconds have passed
+        ' since loading.
+        If Now.TimeOfDay.TotalSeconds - secon < durata Then Exit Sub
         TempoTrascorso = Now.Minute - TempoTrascorso
         Dim A As Integer = Asc(Mid(SuggerimentiMin, Obiett, 1))
         If TempoTrascorso < 1 Then TempoTrascorso = 1
@@ -35,7 +35,7 @@ Public Class frmSuggerimento
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
-        secon = Now.Second
+        secon = Now.TimeOfDay.TotalSeconds
     End Sub
 
     Private Sub Leggi1_Click(sender As System.Object, e As System.EventArgs) Handles Leggi1.Click

@@ -8,9 +8,8 @@ Public Class frmVideo
         ' The player is released before the time check, so playback stops on every close.
         WMP.close()
         WMP.Dispose()
-        ' Nothing is recorded unless the seconds counter has advanced by durata (11) since
-        ' loading.
-        If Now.Second - secon < durata Then Exit Sub
+        ' Nothing is recorded unless durata (11) seconds have passed since loading.
+        If Now.TimeOfDay.TotalSeconds - secon < durata Then Exit Sub
         Dim A As String = ""
         If NomeAlunno <> "" Then
             Try
@@ -30,7 +29,7 @@ Public Class frmVideo
         Catch ex As Exception
             MsgBox(ex.Message)
         End Try
-        secon = Now.Second
+        secon = Now.TimeOfDay.TotalSeconds
     End Sub
 
     Private Sub btnControlla_Click(sender As System.Object, e As System.EventArgs) Handles btnControlla.Click
