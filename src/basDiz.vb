@@ -60,6 +60,18 @@ Module basDiz
         Return Regex.Matches(testo, "(?<!\w)" & Regex.Escape(parola) & "(?!\w)").Count
     End Function
 
+    ''' <summary>
+    ''' RichTextBox.Find(parola, inizio, RichTextBoxFinds.WholeWord) as Windows does it: Mono's Find
+    ''' neither selects the hit nor takes punctuation as the end of a word. The hit is selected and
+    ''' its position returned; with none, -1 and the selection stays.
+    ''' </summary>
+    Public Function TrovaParolaIntera(ByVal rtb As RichTextBox, ByVal parola As String, ByVal inizio As Integer) As Integer
+        Dim m As Match = New Regex("(?<!\w)" & Regex.Escape(parola) & "(?!\w)", RegexOptions.IgnoreCase).Match(rtb.Text, inizio)
+        If Not m.Success Then Return -1
+        rtb.Select(m.Index, m.Length)
+        Return m.Index
+    End Function
+
     Public Function NumLemmiUtente() As Integer
         Return LemmiUtente.Count
     End Function

@@ -455,7 +455,6 @@ Public Class frmEsercizioTipoRV
         If y > 0 Then
             y = y + InStr(s2, Parolagiusta) - 1
             Mid$(s1, y, 1) = "ñ"
-            MsgBox(s1)
         End If
 
         s1 = s1.Replace("'", "ç")   'senza questa sostituzione le apostrofazioni vengono considerate come blanks
@@ -468,6 +467,7 @@ Public Class frmEsercizioTipoRV
         lines1 = SistemaArray(lines1)
         lines2 = SistemaArray(lines2)
         U = UBound(lines1)
+        If UBound(lines2) < U Then ReDim Preserve lines2(U) 'le parole in più del testo dell'alunno contano come differenze
         ReDim pos(1, U)
         L = 0
 
@@ -675,7 +675,7 @@ Public Class frmEsercizioTipoRV
                     RTB.SelectionBackColor = Color.Cyan
                     RTB.SelectionLength = 0
                 Loop
-                txtRisposta.Text = "Risposta corretta: " + L.ToString
+                txtRisposta.Text = "Risposta corretta: " + T1(3)
 
 
             Case 2
@@ -972,7 +972,7 @@ Public Class frmEsercizioTipoRV
             ac = 0
         End If
         blnTrovaNuovo = False
-        pos = RTB.Find(txtTrova.Text, ac, Len(RTB.Text), RichTextBoxFinds.WholeWord)
+        pos = basDiz.TrovaParolaIntera(RTB, txtTrova.Text, ac)
         If pos = -1 Then
             MsgBox("Fine della ricerca", vbInformation)
             ' After the last hit, the next click searches again from near the top.
@@ -1002,9 +1002,9 @@ Public Class frmEsercizioTipoRV
 
         c = 0           'inizializza sempre a 0
         For Each s In stringhe
-            ' Find selects the hit, so the underline test reads that word and the next search
+            ' TrovaParolaIntera selects the hit, so the underline test reads that word and the next search
             ' starts just after it.
-            RTB.Find(s, c, RichTextBoxFinds.WholeWord)
+            basDiz.TrovaParolaIntera(RTB, s, c)
             c = RTB.SelectionStart + RTB.SelectionLength        'prepara la posizione per la prossima ricerca
             If myUnderline.SelectionUnderlineStyle = Underline.UnderlineStyle.Wave Then TogliOnda()
         Next
@@ -1090,12 +1090,13 @@ Public Class frmEsercizioTipoRV
             Me.Cursor = Cursors.Default
             Exit Sub
         End If
+        If NErrori < 0 Then NErrori = 0
         ' errata is 1-based. Each search starts after the previous hit, so repeated words are
         ' marked in order.
         For i = 1 To NErrori
             Try
 
-                RTB.Find(errata(i), c, Len(RTB.Text), RichTextBoxFinds.WholeWord)
+                basDiz.TrovaParolaIntera(RTB, errata(i), c)
                 MettiOnda()
 
                 c = RTB.SelectionStart + RTB.SelectionLength
@@ -1171,7 +1172,7 @@ Public Class frmEsercizioTipoRV
         Dim Nords As Integer = NErrori
 
         ' With no errors this reads lemma(0), which is Nothing and equals "" in VB, so Nords
-        ' becomes -1. Ortografia clamps it back to 0.
+        ' becomes -1. Ortografia and SegnaErrori clamp it back to 0.
         If lemma(NErrori) = "" Then Nords = NErrori - 1
         ' Blanked entries are packed out here, walking down from NErrori - 1; the last slot is
         ' handled just above. Example: slots 1 to 3 holding "x", "", "y" give Nords 3. Slot 2 is
@@ -1245,7 +1246,7 @@ Public Class frmEsercizioTipoRV
         For l = 1 To NErrori
             Try
 
-                pointer = RTB.Find(errata(l), j, Len(RTB.Text), RichTextBoxFinds.WholeWord)
+                pointer = basDiz.TrovaParolaIntera(RTB, errata(l), j)
                 If pointer = -1 Then
                     i = i + 1               'i rappresenta il numero delle parole corrette
                     errata(l) = ""
@@ -1345,7 +1346,7 @@ Public Class frmEsercizioTipoRV
             Pos1 = lbPos.Items(indice)
             ' Searching from the stored position selects that exact occurrence. If the word is no
             ' longer there, the entry is dropped.
-            Pos2 = RTB.Find(parola, Pos1, Len(RTB.Text), RichTextBoxFinds.WholeWord)
+            Pos2 = basDiz.TrovaParolaIntera(RTB, parola, Pos1)
             SuggIdx = lbSuggerimenti.SelectedIndex          'Memorizza selectedIndex
 
             If Pos2 = -1 Then
@@ -1381,6 +1382,9 @@ Public Class frmEsercizioTipoRV
         UltimaSostituita = RTB.SelectedText
         UltimaSostituente = lbSuggerimenti.Items(lbSuggerimenti.SelectedIndex).ToString
         RTB.SelectedText = lbSuggerimenti.Items(lbSuggerimenti.SelectedIndex).ToString   'Effettua la sostituzione
+        For k As Integer = lbErrate.SelectedIndex + 1 To lbPos.Items.Count - 1     'le parole che seguono slittano con la sostituzione
+            lbPos.Items(k) = lbPos.Items(k) + Len(UltimaSostituente) - Len(UltimaSostituita)
+        Next
         RTB.SelectionBackColor = SfondoRTB
         TogliErrata()       'Toglie la parola errata dagli array degli errori e la cancella da lbErrate e lbPos
 
@@ -1415,7 +1419,7 @@ Public Class frmEsercizioTipoRV
         Next
         On Error Resume Next            'fondamentale
         lbErrate.Items.RemoveAt(lbErrate.SelectedIndex)
-        lbPos.Items.RemoveAt(lbErrate.SelectedIndex)
+        lbPos.Items.RemoveAt(pointer - 1)
         lbSuggerimenti.Items.Clear()
         ' Setting SelectedIndex also raises lbErrate_SelectedIndexChanged, which selects and
         ' speaks the word.

@@ -1,0 +1,126 @@
+''' <summary>
+''' The text-revision exercise (type 5, frmEsercizioTipoRV) with the real spell checker, hunspell
+''' with the Italian dictionary.
+''' </summary>
+Public Class RevisioneTests
+    ''' <summary>
+    ''' A new pupil opens exercise REV-n as the chain does; the instruction window that the form
+    ''' opens when shown is closed.
+    ''' </summary>
+    Private Shared Function Apri(ByVal n As Integer) As frmEsercizioTipoRV
+        NuovaCartella()
+        CreaUtente("Prova", "ABCDE")
+        ApriUtente("Prova=ABCDE")
+        Obiett = 5
+        NumEsercizio = n
+        esercizio = "REV-" & n
+        TrovaTipo(esercizio)
+        Dim t As New Timer With {.Interval = 20}
+        AddHandler t.Tick, Sub()
+                               For Each f As Form In Application.OpenForms.Cast(Of Form)().ToList()
+                                   If TypeOf f Is frmConsegna Then f.Close()
+                               Next
+                           End Sub
+        t.Start()
+        Dim frm As New frmEsercizioTipoRV
+        frm.Show()
+        For i = 1 To 20
+            Application.DoEvents()
+            Threading.Thread.Sleep(10)
+        Next
+        t.Stop()
+        t.Dispose()
+        Return frm
+    End Function
+
+    ''' <summary>Picks the suggestion for the selected error and presses SOSTITUISCI.</summary>
+    Private Shared Sub Sostituisci(ByVal f As frmEsercizioTipoRV, ByVal giusta As String)
+        f.lbSuggerimenti.SelectedIndex = f.lbSuggerimenti.Items.IndexOf(giusta)
+        f.btnSostituisci.PerformClick()
+    End Sub
+
+    <Fact>
+    Public Sub Sottotipo0CorrettoConISuggerimentiDaBene()
+        Dim f = Apri(11)
+        f.btnTrovaErrori.PerformClick()
+        Dim u As New Underline(f.RTB)
+        f.RTB.Select(f.RTB.Text.IndexOf("quore"), 5)
+        Assert.Equal(Underline.UnderlineStyle.Wave, u.SelectionUnderlineStyle)
+        f.btnCorreggiErrori.PerformClick()
+        f.RTB.Select(f.RTB.Text.IndexOf("quore"), 5)
+        Assert.Equal(Underline.UnderlineStyle.None, u.SelectionUnderlineStyle)
+        Assert.Equal({"setimane", "quore", "pocchissima", "perche", "ucelli"}, f.lbErrate.Items.Cast(Of String)())
+        For Each giusta In {"settimane", "cuore", "pochissima", "perché", "uccelli"}
+            Sostituisci(f, giusta)
+        Next
+        Assert.Equal(T1(3), f.RTB.Text)
+        ConMessaggi(Sub() f.btnControlla.PerformClick())
+        Assert.Empty(Messaggi)
+        Assert.Equal("A", Mid(OB(5), 11, 1))
+        Assert.True(f.pbProsegui.Visible)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Sottotipo0ParolaIgnorataNonPassa()
+        Dim f = Apri(3)
+        f.btnCorreggiErrori.PerformClick()
+        f.btnIgnora.PerformClick()
+        Assert.Equal({"goccie", "atraverso"}, f.lbErrate.Items.Cast(Of String)())
+        Assert.Equal(f.lbErrate.Items.Count, f.lbPos.Items.Count)
+        ' "gocce" is shorter: the next error must still be found where it now stands.
+        Sostituisci(f, "gocce")
+        Sostituisci(f, "attraverso")
+        Assert.Equal(T1(3).Replace("fredda", "freda"), f.RTB.Text)
+        ConMessaggi(Sub() f.btnControlla.PerformClick())
+        Assert.Equal({"Ci sono correzioni errate"}, Messaggi)
+        Assert.Equal("a", Mid(OB(5), 3, 1))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub Sottotipo1RispostaSbagliataPoiGiusta()
+        Dim f = Apri(2)
+        Assert.True(f.txtRisposta.Visible)
+        f.txtRisposta.Text = "3"
+        ConMessaggi(Sub() f.btnControlla.PerformClick())
+        Assert.Equal({"Conta con più attenzione"}, Messaggi)
+        Assert.Equal("a", Mid(OB(5), 2, 1))
+        Messaggi.Clear()
+        f.txtRisposta.Text = "4"
+        ConMessaggi(Sub() f.btnControlla.PerformClick())
+        Assert.Empty(Messaggi)
+        Assert.Equal("B", Mid(OB(5), 2, 1))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub IlCorrettoreDaSuggerimentiConGliAccenti()
+        Dim f = Apri(3)
+        f.RTB.Text = "-- Perché la citta è bella"
+        f.Ortografia()
+        Assert.Equal({"citta"}, f.lbErrate.Items.Cast(Of String)())
+        Assert.Equal("città", f.lbSuggerimenti.Items(0))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub TestoPulitoETestoPiuLungoNonBloccanoIlControllo()
+        ' Segna Errori on a text without errors leaves no errors to correct.
+        Dim f = Apri(3)
+        f.RTB.Text = T1(3)
+        f.btnCorreggiErrori.PerformClick()
+        f.btnTrovaErrori.PerformClick()
+        ConMessaggi(Sub() f.btnControlla.PerformClick())
+        Assert.Empty(Messaggi)
+        Assert.Equal("A", Mid(OB(5), 3, 1))
+        f.Close()
+        ' A text with more words than the answer is wrong, without an exception.
+        f = Apri(3)
+        f.RTB.Text = T1(3) & " Fine della storia."
+        f.btnCorreggiErrori.PerformClick()
+        ConMessaggi(Sub() f.btnControlla.PerformClick())
+        Assert.Equal({"Ci sono correzioni errate"}, Messaggi)
+        f.Close()
+    End Sub
+End Class
