@@ -213,16 +213,17 @@ Module basStrutture
         End If
         NomeAlunno = nome
         Dim s As String = ""
-        Dim palun As String = CartellaDati & nome & ".4s"
+        ' Pupils are saved as nome=PW.4s, the default user as UTENTE.4s.
+        Dim palun As String = CartellaDati & nome & If(nome = "UTENTE", "", "=*") & ".4s"
         s = Dir(palun, FileAttribute.Normal)
         If s <> "" Then
             MsgBox("Utente già esistente", MsgBoxStyle.Critical)
             Return False
         End If
         If NomeAlunno = "UTENTE" Then
-            NomeFile = CartellaDati & nome & ".4s"
+            NomeFile = nome & ".4s"
         Else
-            NomeFile = CartellaDati & nome & "=" & PWA & ".4s"
+            NomeFile = nome & "=" & PWA & ".4s"
         End If
         Dim k As Integer
         SessoEta = Sesso & Eta & DSA
@@ -232,7 +233,7 @@ Module basStrutture
             ' code.
             UltimoUtente += 1
             CodiceUtente = Codice(UltimoUtente)
-            FileOpen(NumFileAperto, NomeFile, OpenMode.Output)
+            FileOpen(NumFileAperto, CartellaDati & NomeFile, OpenMode.Output)
             PrintLine(NumFileAperto, CodiceUtente & NomeAlunno)
             PrintLine(NumFileAperto, SessoEta)
             For k = 1 To 5

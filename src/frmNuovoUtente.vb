@@ -2,10 +2,10 @@ Public Class frmNuovoUtente
     Dim itm(4) As String, d As String = basApiLeggiXme.Percorso & "\dx.n"
 
     Private Sub OK_Button_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles OK_Button.Click
-        If OK_Button.Text = "CHIUDI" Then Me.Dispose() : Exit Sub
+        If OK_Button.Text = "CHIUDI" Then Me.Close() : Exit Sub
         If Not Verifica() Then Exit Sub
-        NomeDocente = txNome.Text
-        Luogo = txLuogo.Text
+        NomeDocente = Trim(txNome.Text)
+        Luogo = Trim(txLuogo.Text)
         UltimoUtente = 0
         SalvaDocente()
         OK_Button.Text = "CHIUDI"
