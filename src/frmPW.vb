@@ -21,7 +21,7 @@ Public Class frmPW
     End Sub
 
     Private Sub btnAlunno_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAlunno.Click
-        Dim pw As String = txtAlunno.Text.Trim()
+        Dim pw As String = UCase(txtAlunno.Text.Trim())
         If pw = "" Then
             ' Without a password the pupil works as the default user UTENTE.
             If Not File.Exists(CartellaDati & "UTENTE.4s") Then
