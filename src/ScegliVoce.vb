@@ -168,9 +168,9 @@ Friend Class ScegliVoce
 	Private Sub Button3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button3.Click
 
 
-		' Without Project.cfg there are no earlier settings to go back to, so the user either ends
+		' Without Project_4S.cfg there are no earlier settings to go back to, so the user either ends
 		' the program or stays here.
-		If Not File.Exists(basDiz.PercorsoOrtografici & "\Project.cfg") Then
+		If Not File.Exists(basDiz.PercorsoOrtografici & "\Project_4S.cfg") Then
 			Dim Bottone As Integer
 			' 4+16 asks Yes/No with the error icon, and 6 is the Yes answer.
 			Bottone = MsgBox("NON E' POSSIBILE PROSEGUIRE" & vbCrLf & "SENZA AVER SCELTO LE IMPOSTAZIONI DI BASE." & vbCrLf & vbCrLf & "CHIUDO IL PROGRAMMA?", 4 + 16,)

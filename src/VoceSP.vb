@@ -49,7 +49,8 @@ Module VoceSP
     ''' </summary>
     Private Sub Prepara()
         FermaVoce()
-        If Parlante <> "" Then Sintesi.SelectVoice(Parlante)
+        ' Parlante may hold the short name listed in ScegliVoce, so the voice is chosen by its index.
+        If Parlante <> "" Then Sintesi.SelectVoice(NomeVoce(intParlante))
         Sintesi.Rate = Velocita
         Sintesi.Volume = Volume
     End Sub
