@@ -62,7 +62,7 @@ Module modHotKey
         Dim processorArchitecture As String
         processorArchitecture = Environment.GetEnvironmentVariable("PROCESSOR_ARCHITECTURE")
         getOSArchitectureLegacy = IIf(String.IsNullOrEmpty(processorArchitecture) _
-            Or (String.Compare(processorArchitecture, 0, "x86", 0, 3, True) = 0), 32, 64)
+            OrElse (String.Compare(processorArchitecture, 0, "x86", 0, 3, True) = 0), 32, 64)
     End Function
 
     ''' <summary>
