@@ -294,6 +294,8 @@ Public Class frmEsercizioTipoR0
             End If
             RTB1.Focus()
         End If
+        ' Once PROSEGUI shows (solved, or the answer shown) CONTROLLA goes, so the letter stays.
+        btnControlla.Visible = Not pbProsegui.Visible
         RTB1.SelectionStart = 0
         RTB1.SelectionLength = 0
         ' Progress is saved after every check, right or wrong, so the letters above persist

@@ -1,0 +1,78 @@
+Imports System.Reflection
+
+''' <summary>
+''' The summary exercises: R0 (type 19, technique and rewrite), R1 (type 4, highlighting) and R4
+''' (type 18, a title for each of three passages), opened by the chain as the menu opens them.
+''' </summary>
+Public Class RiassuntoTests
+    ''' <summary>A new pupil, then the exercise after numero in the section, in its form.</summary>
+    Private Function Apri(Of T As Form)(ByVal sezione As Integer, ByVal numero As Integer) As T
+        NuovaCartella()
+        CreaUtente("Mario", "AB")
+        ApriUtente("Mario=AB")
+        Obiett = sezione
+        NumEsercizio = numero
+        ScegliEsercizio(New Form)
+        Application.DoEvents()
+        Return Application.OpenForms.OfType(Of T)().First()
+    End Function
+
+    ''' <summary>The section's line as saved in the pupil's file.</summary>
+    Private Function Salvato() As String
+        Return File.ReadAllLines(CartellaDati & NomeFile)(Obiett + 1)
+    End Function
+
+    ''' <summary>A click on a control that has no PerformClick, such as a label.</summary>
+    Private Sub Clicca(ByVal c As Control)
+        GetType(Control).GetMethod("OnClick", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(c, {EventArgs.Empty})
+    End Sub
+
+    <Fact>
+    Public Sub R0TecnicaGiustaERiscritturaSalvanoA()
+        Dim f = Apri(Of frmEsercizioTipoR0)(3, 1)
+        f.rb2.PerformClick()
+        f.RTB2.Text = "Gli antichi Romani adoravano  molti dèi ."
+        f.btnControlla.PerformClick()
+        Assert.Equal("@A", Left(Salvato(), 2))
+        Assert.Equal("B", Mid(Salvato(), 22, 1))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub R0TecnicaSbagliataRifiutataEControllaNonRiscriveIlRisultato()
+        Dim f = Apri(Of frmEsercizioTipoR0)(3, 1)
+        ConMessaggi(Sub() f.rb1.PerformClick())
+        Assert.Equal({"Riprova"}, Messaggi)
+        Assert.False(f.Panel1.Visible)
+        f.rb2.PerformClick()
+        Assert.True(f.Panel1.Visible)
+        f.RTB2.Text = "Gli antichi Romani adoravano molte divinità"
+        f.btnControlla.PerformClick()
+        f.btnControlla.PerformClick()
+        Assert.Equal("@B", Left(Salvato(), 2))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub R4TreTitoliGiustiSalvanoA()
+        Dim f = Apri(Of frmEsercizioTipoR4)(2, 11)
+        Clicca(f.titolo_1_2)
+        Clicca(f.titolo_2_1)
+        Clicca(f.titolo_3_3)
+        f.btnControlla.PerformClick()
+        Assert.Equal("A", Mid(Salvato(), 12, 1))
+        Assert.True(f.pbProsegui.Visible)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub R4ControllaVuoleUnTitoloPerBrano()
+        Dim f = Apri(Of frmEsercizioTipoR4)(2, 11)
+        Clicca(f.titolo_1_2)
+        Clicca(f.titolo_2_1)
+        ConMessaggi(Sub() f.btnControlla.PerformClick())
+        Assert.Equal({"DEVI PRIMA SCEGLIERE UN TITOLO PER CIASCUNO DEI TRE BRANI."}, Messaggi)
+        Assert.Equal("@", Mid(OB(2), 12, 1))
+        f.Close()
+    End Sub
+End Class
