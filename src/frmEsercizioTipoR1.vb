@@ -164,7 +164,7 @@ Public Class frmEsercizioTipoR1
         ' copy whose background is set to white, so that nothing counts as highlighted.
         RTB.Rtf = RTB2.Rtf
         RTB.SelectAll()
-        RTB.SelectionBackColor = Color.White
+        ColoraSfondo(RTB, Color.White)
         RTB.SelectionLength = 0
         ' Baseline for btnAnnullaCancellazione.
         tmpRTF = RTB.Rtf
@@ -340,7 +340,7 @@ Public Class frmEsercizioTipoR1
             ' A character counts as highlighted only when its back colour has red 0. Both
             ' highlight colours have red 0 and white has red 255, so every highlight check in this
             ' form relies on that channel.
-            If rtbTesto.SelectionBackColor.R = 0 Then
+            If SfondoSelezione(rtbTesto).R = 0 Then
                 TestoEvid += rtbTesto.SelectedText
                 blnTrovato = True
             Else
@@ -372,7 +372,7 @@ Public Class frmEsercizioTipoR1
 
             RTB.SelectionStart = I
             RTB.SelectionLength = 1
-            If RTB.SelectionBackColor.R = 0 Then
+            If SfondoSelezione(RTB).R = 0 Then
                 TestoEvid += RTB.SelectedText
             Else
                 If TestoEvid <> "" Then
@@ -406,7 +406,7 @@ Public Class frmEsercizioTipoR1
 
             RTB2.SelectionStart = I
             RTB2.SelectionLength = 1
-            If RTB2.SelectionBackColor.R = 0 Then
+            If SfondoSelezione(RTB2).R = 0 Then
                 TestoEvid += RTB2.SelectedText
             Else
                 If TestoEvid <> "" Then
@@ -446,7 +446,7 @@ Public Class frmEsercizioTipoR1
             RTB.SelectionLength = 1
             ' A nonzero red channel converts to True, so this keeps the characters that are not
             ' highlighted.
-            If RTB.SelectionBackColor.R Then
+            If SfondoSelezione(RTB).R Then
                 TestoEvid += RTB.SelectedText
             End If
         Next
@@ -466,11 +466,11 @@ Public Class frmEsercizioTipoR1
         SistemaSelezione(RTB)
         ' Toggle. A selection that is not yet highlighted gets highlighted, otherwise it is
         ' restored. NumeroSelezioni is the net count that btnControlla requires to be at least 1.
-        If RTB.SelectionBackColor.R Then
-            RTB.SelectionBackColor = ColoreEvidenziato
+        If SfondoSelezione(RTB).R Then
+            ColoraSfondo(RTB, ColoreEvidenziato)
             NumeroSelezioni += 1
         Else
-            RTB.SelectionBackColor = SfondoRTB
+            ColoraSfondo(RTB, SfondoRTB)
             NumeroSelezioni -= 1
         End If
         RTB.Focus()
@@ -607,7 +607,7 @@ Public Class frmEsercizioTipoR1
         If interruzioni = 0 Then
             RTB.SelectionStart = 50
             RTB.SelectionLength = 1
-            If RTB.SelectionBackColor.R = 0 Then
+            If SfondoSelezione(RTB).R = 0 Then
                 Segnala("Selezionare tutto è come non selezionare niente.")
                 DisEvidenziaTutto()
             Else
@@ -761,7 +761,7 @@ Public Class frmEsercizioTipoR1
     End Sub
     Sub DisEvidenziaTutto()
         RTB.SelectAll()
-        RTB.SelectionBackColor = SfondoRTB
+        ColoraSfondo(RTB, SfondoRTB)
         RTB.SelectionLength = 0
     End Sub
 
@@ -843,7 +843,7 @@ Public Class frmEsercizioTipoR1
         ' Nothing to keep means only the highlighting is cleared.
         If evid = "" Then
             RTB.SelectAll()
-            RTB.SelectionBackColor = SfondoRTB
+            ColoraSfondo(RTB, SfondoRTB)
             RTB.SelectionLength = 0
             Exit Sub
         End If
@@ -852,7 +852,7 @@ Public Class frmEsercizioTipoR1
         RTB.SelectionLength = lungh
         ' The kept text goes through the clipboard, so whatever the user had copied is replaced.
         Clipboard.SetText(evid)
-        RTB.SelectionBackColor = SfondoRTB
+        ColoraSfondo(RTB, SfondoRTB)
         RTB.Paste()
         RTB.SelectionLength = 0
     End Sub
@@ -884,7 +884,7 @@ Public Class frmEsercizioTipoR1
         End If
         RTB.Text = evid
         RTB.SelectAll()
-        RTB.SelectionBackColor = SfondoRTB
+        ColoraSfondo(RTB, SfondoRTB)
         RTB.SelectionLength = 0
     End Sub
 

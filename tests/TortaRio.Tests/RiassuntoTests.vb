@@ -7,6 +7,8 @@ Imports System.Reflection
 Public Class RiassuntoTests
     ''' <summary>A new pupil, then the exercise after numero in the section, in its form.</summary>
     Private Function Apri(Of T As Form)(ByVal sezione As Integer, ByVal numero As Integer) As T
+        ' A form left open by a failed test would be shown again instead of loading the exercise.
+        Application.OpenForms.Cast(Of Form)().ToList().ForEach(Sub(v) v.Close())
         NuovaCartella()
         CreaUtente("Mario", "AB")
         ApriUtente("Mario=AB")
@@ -50,6 +52,35 @@ Public Class RiassuntoTests
         f.btnControlla.PerformClick()
         f.btnControlla.PerformClick()
         Assert.Equal("@B", Left(Salvato(), 2))
+        f.Close()
+    End Sub
+
+    ''' <summary>Highlights each phrase as the pupil does: selects it, then the F1 button.</summary>
+    Private Sub Evidenzia(ByVal f As frmEsercizioTipoR1, ByVal ParamArray frasi() As String)
+        For Each frase As String In frasi
+            f.RTB.Select(f.RTB.Text.IndexOf(frase), frase.Length)
+            f.btnEvidenzia.PerformClick()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub R1EvidenziandoLeFrasiChiaveSalvaA()
+        Dim f = Apri(Of frmEsercizioTipoR1)(3, 12)
+        Evidenzia(f, "città indipendenti", "le sue leggi", "la stessa lingua", "l'acropoli", "Atene e Sparta")
+        ConMessaggi(Sub() f.btnControlla.PerformClick())
+        Assert.Empty(Messaggi)
+        Assert.Equal("A", Mid(Salvato(), 13, 1))
+        Assert.True(f.pbProsegui.Visible)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub R1DueSelezioniSonoTroppoPoche()
+        Dim f = Apri(Of frmEsercizioTipoR1)(3, 12)
+        Evidenzia(f, "città indipendenti", "le sue leggi")
+        ConMessaggi(Sub() f.btnControlla.PerformClick())
+        Assert.Equal({"Troppo piccolo il numero delle selezioni."}, Messaggi)
+        Assert.Equal("a", Mid(Salvato(), 13, 1))
         f.Close()
     End Sub
 
