@@ -546,7 +546,7 @@ Partial Class frmEsercizioTipoR1
         '
         'lblConsegna
         '
-        Me.lblConsegna.AutoSize = True
+        Me.lblConsegna.AutoSize = False
         Me.lblConsegna.BackColor = System.Drawing.Color.White
         Me.lblConsegna.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
         Me.lblConsegna.Font = New System.Drawing.Font("Verdana", 14.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
