@@ -222,21 +222,21 @@ Public Class frmEsercizioTipo01
         cornice.Visible = True
         ' risposta holds the original index 1 to 3, which is compared with T1(5).
         risposta = h(1)
-        btnControlla.Visible = True
+        btnControlla.Visible = Not pbProsegui.Visible
     End Sub
 
     Private Sub P2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P2.Click
         cornice.Left = P2.Left - 12
         cornice.Visible = True
         risposta = h(2)
-        btnControlla.Visible = True
+        btnControlla.Visible = Not pbProsegui.Visible
     End Sub
 
     Private Sub PictureBox3_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles P3.Click
         cornice.Left = P3.Left - 12
         cornice.Visible = True
         risposta = h(3)
-        btnControlla.Visible = True
+        btnControlla.Visible = Not pbProsegui.Visible
     End Sub
 
     Private Sub cmdImpostazioni_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles cmdImpostazioni.Click

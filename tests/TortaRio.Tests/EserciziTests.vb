@@ -79,6 +79,9 @@ Public Class EserciziTests
         Dim h() As Integer = GetType(frmEsercizioTipo01).GetField("h", BindingFlags.NonPublic Or BindingFlags.Instance).GetValue(f)
         Clicca({f.P1, f.P2, f.P3}(Array.IndexOf(h, CInt(T1(5))) - 1))
         f.btnControlla.PerformClick()
+        ' A solved exercise is not checked again.
+        Clicca(f.P1)
+        Assert.False(f.btnControlla.Visible)
         Giusto(f, "A", f.pbProsegui)
     End Sub
 
