@@ -9,6 +9,7 @@ Public Class frmPW
     Private Sub frmPW_Shown(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Shown
         Text = My.Application.Info.Title
         sfondo.Show()
+        BringToFront()
         ' First start: the teacher registers, and closing that window shows this one again.
         If Not File.Exists(Percorso & "\dx.n") Then
             Hide()
