@@ -64,6 +64,77 @@ Module basVisualizza
         Return c
     End Function
 
+    ''' <summary>
+    ''' Sets rtb.Rtf keeping each \highlightN run's colour as its background, which Mono's
+    ''' RichTextBox drops when loading. Under Mono the highlights are loaded as text colours; each
+    ''' run whose text colour is not the box's ForeColor then gets that colour, as the named colour
+    ''' of the same components (Color.Aqua, as the forms compare with), as background through
+    ''' ColoraSfondo, which also gives its text the box's colour again.
+    ''' </summary>
+    Public Sub CaricaEvidenziato(ByVal rtb As RichTextBox, ByVal rtf As String)
+        If Type.GetType("Mono.Runtime") Is Nothing Then rtb.Rtf = rtf : Exit Sub
+        rtb.Rtf = rtf.Replace("\highlight", "\cf")
+        Dim nomi = [Enum].GetValues(GetType(KnownColor)).Cast(Of KnownColor).Select(AddressOf Color.FromKnownColor).Where(Function(k) Not k.IsSystemColor)
+        For Each p() As Object In Pezzi(rtb, "Color", rtb.ForeColor)
+            Dim c As Color = p(2)
+            rtb.Select(p(0), p(1))
+            ColoraSfondo(rtb, nomi.Concat({c}).First(Function(k) k.ToArgb() = c.ToArgb()))
+        Next
+        rtb.Select(0, 0)
+    End Sub
+
+    ''' <summary>
+    ''' rtb.Rtf with each run's background written as \highlightN, for CaricaEvidenziato: Mono's
+    ''' Rtf leaves backgrounds out, so there each coloured run has its background as text colour
+    ''' while the Rtf is read, then ColoraSfondo gives it back its text colour.
+    ''' </summary>
+    Public Function RtfEvidenziato(ByVal rtb As RichTextBox) As String
+        If Type.GetType("Mono.Runtime") Is Nothing Then Return rtb.Rtf
+        Dim inizio As Integer = rtb.SelectionStart, lungo As Integer = rtb.SelectionLength
+        Dim colorati As List(Of Object()) = Pezzi(rtb, "BackColor", rtb.BackColor)
+        For Each p() As Object In colorati
+            rtb.Select(p(0), p(1))
+            rtb.SelectionColor = p(2)
+        Next
+        Dim rtf As String = rtb.Rtf.Replace("\cf", "\highlight")
+        For Each p() As Object In colorati
+            rtb.Select(p(0), p(1))
+            ColoraSfondo(rtb, p(2))
+        Next
+        rtb.Select(inizio, lungo)
+        Return rtf
+    End Function
+
+    ''' <summary>
+    ''' The runs of rtb's text, as {start, length, colour}, whose colour named proprieta ("Color"
+    ''' of the text or "BackColor") is set and differs from normale; line endings are left out.
+    ''' </summary>
+    Private Function Pezzi(ByVal rtb As RichTextBox, ByVal proprieta As String, ByVal normale As Color) As List(Of Object())
+        Dim doc As Object = Documento(rtb)
+        Dim lista As New List(Of Object())
+        For n As Integer = 1 To Membro(doc, "Lines")
+            Dim riga As Object = Membro(doc, "GetLine", n)
+            Dim pezzo As Object = Membro(riga, "tags")
+            Do While pezzo IsNot Nothing
+                Dim c As Color = Membro(pezzo, proprieta)
+                Dim da As Integer = Membro(pezzo, "Start") - 1
+                Dim lungo As Integer = Math.Min(CInt(Membro(pezzo, "Length")), CInt(Membro(riga, "TextLengthWithoutEnding")) - da)
+                If Not c.IsEmpty AndAlso c.ToArgb() <> normale.ToArgb() AndAlso lungo > 0 Then lista.Add({Membro(doc, "LineTagToCharIndex", riga, da), lungo, c})
+                pezzo = Membro(pezzo, "Next")
+            Loop
+        Next
+        Return lista
+    End Function
+
+    ''' <summary>A property, field or method (called with argomenti) of one of Mono's inner objects.</summary>
+    Private Function Membro(ByVal o As Object, ByVal nome As String, ByVal ParamArray argomenti() As Object) As Object
+        Dim tutti As Reflection.BindingFlags = Interni Or Reflection.BindingFlags.Public
+        Dim t As Type = o.GetType()
+        If t.GetProperty(nome, tutti) IsNot Nothing Then Return t.GetProperty(nome, tutti).GetValue(o)
+        If t.GetField(nome, tutti) IsNot Nothing Then Return t.GetField(nome, tutti).GetValue(o)
+        Return t.GetMethod(nome, tutti).Invoke(o, argomenti)
+    End Function
+
     Private Const Interni As Reflection.BindingFlags = Reflection.BindingFlags.Instance Or Reflection.BindingFlags.NonPublic
 
     Private Function Documento(ByVal rtb As RichTextBox) As Object

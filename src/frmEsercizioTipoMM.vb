@@ -303,7 +303,7 @@ Public Class frmEserciziotipoMM
         End Select
         ' Saved after the exercise is loaded, so btnAnnullaMappa can return to the starting text
         ' when M1 was never pressed.
-        tmpRTF = RTB.Rtf 'salvo la situazione iniziale
+        tmpRTF = RtfEvidenziato(RTB) 'salvo la situazione iniziale
 
     End Sub
 
@@ -396,8 +396,8 @@ Public Class frmEserciziotipoMM
 
 
             MettiNumero(NumEsercizio)
-            RTB2.Rtf = ApriRTF(esistente)
-            RTB.Rtf = ApriRTF(esistente2)
+            CaricaEvidenziato(RTB2, ApriRTF(esistente))
+            CaricaEvidenziato(RTB, ApriRTF(esistente2))
 
         Else
             MsgBox("File non trovato")
@@ -542,7 +542,7 @@ Public Class frmEserciziotipoMM
 
             RTB.SelectionStart = i
             RTB.SelectionLength = 1
-            ColoreCorrente = RTB.SelectionBackColor
+            ColoreCorrente = SfondoSelezione(RTB)
             If ColoreCorrente = ColEv0 Then
                 ' Once the origin has been written, any further printable green character aborts
                 ' the whole outline. Green line breaks (code 10 or 13) are ignored.
@@ -649,12 +649,12 @@ Public Class frmEserciziotipoMM
         If RTB.SelectionLength < 1 Then Exit Sub
         ' Acts as a toggle. Text that already has any highlight is cleared rather than recoloured,
         ' and the count goes down by one. The count therefore tracks toggles, not coloured words.
-        If RTB.SelectionBackColor = SfondoRTB Then
-            RTB.SelectionBackColor = ColEv0
+        If SfondoSelezione(RTB) = SfondoRTB Then
+            ColoraSfondo(RTB, ColEv0)
             NumEvidenziazioni = NumEvidenziazioni + 1
 
         Else
-            RTB.SelectionBackColor = SfondoRTB
+            ColoraSfondo(RTB, SfondoRTB)
             NumEvidenziazioni = NumEvidenziazioni - 1
 
         End If
@@ -667,11 +667,11 @@ Public Class frmEserciziotipoMM
     Sub Evidenzia1()
 
         If RTB.SelectionLength < 1 Then Exit Sub
-        If RTB.SelectionBackColor = SfondoRTB Then
-            RTB.SelectionBackColor = ColEv1
+        If SfondoSelezione(RTB) = SfondoRTB Then
+            ColoraSfondo(RTB, ColEv1)
             NumEvidenziazioni = NumEvidenziazioni + 1
         Else
-            RTB.SelectionBackColor = SfondoRTB
+            ColoraSfondo(RTB, SfondoRTB)
             NumEvidenziazioni = NumEvidenziazioni - 1
         End If
 
@@ -683,11 +683,11 @@ Public Class frmEserciziotipoMM
     Sub Evidenzia2()
 
         If RTB.SelectionLength < 1 Then Exit Sub
-        If RTB.SelectionBackColor = SfondoRTB Then
-            RTB.SelectionBackColor = ColEv2
+        If SfondoSelezione(RTB) = SfondoRTB Then
+            ColoraSfondo(RTB, ColEv2)
             NumEvidenziazioni = NumEvidenziazioni + 1
         Else
-            RTB.SelectionBackColor = SfondoRTB
+            ColoraSfondo(RTB, SfondoRTB)
             NumEvidenziazioni = NumEvidenziazioni - 1
         End If
 
@@ -699,11 +699,11 @@ Public Class frmEserciziotipoMM
     Sub Evidenzia3()
 
         If RTB.SelectionLength < 1 Then Exit Sub
-        If RTB.SelectionBackColor = SfondoRTB Then
-            RTB.SelectionBackColor = ColEv3
+        If SfondoSelezione(RTB) = SfondoRTB Then
+            ColoraSfondo(RTB, ColEv3)
             NumEvidenziazioni = NumEvidenziazioni + 1
         Else
-            RTB.SelectionBackColor = SfondoRTB
+            ColoraSfondo(RTB, SfondoRTB)
             NumEvidenziazioni = NumEvidenziazioni - 1
         End If
 
@@ -715,11 +715,11 @@ Public Class frmEserciziotipoMM
     Sub Evidenzia4()
 
         If RTB.SelectionLength < 1 Then Exit Sub
-        If RTB.SelectionBackColor = SfondoRTB Then
-            RTB.SelectionBackColor = ColEv4
+        If SfondoSelezione(RTB) = SfondoRTB Then
+            ColoraSfondo(RTB, ColEv4)
             NumEvidenziazioni = NumEvidenziazioni + 1
         Else
-            RTB.SelectionBackColor = SfondoRTB
+            ColoraSfondo(RTB, SfondoRTB)
             NumEvidenziazioni = NumEvidenziazioni - 1
         End If
 
@@ -791,7 +791,7 @@ Public Class frmEserciziotipoMM
 
     Private Sub btnAnnullaMappa_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnnullaMappa.Click
         If tmpRTF <> "" Then
-            RTB.Rtf = tmpRTF
+            CaricaEvidenziato(RTB, tmpRTF)
             M1cliccato = False
         End If
 
@@ -815,7 +815,7 @@ Public Class frmEserciziotipoMM
         M1cliccato = True
         ' The highlighted RTF is kept before CreaLaMappa2 replaces the text, so btnAnnullaMappa
         ' can bring the colours back.
-        tmpRTF = RTB.Rtf
+        tmpRTF = RtfEvidenziato(RTB)
         CreaLaMappa2()
 
         btnM2.Enabled = True

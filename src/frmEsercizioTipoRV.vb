@@ -492,7 +492,7 @@ Public Class frmEsercizioTipoRV
                 If lines1(i) = ParolaSbagliata Then
                     RTB.SelectionStart = pos(0, i)             'identifica l'errore
                     RTB.SelectionLength = pos(1, i)
-                    RTB.SelectionBackColor = Color.Yellow
+                    ColoraSfondo(RTB, Color.Yellow)
                 End If
             ElseIf TipoEs = 5 Or TipoEs = 0 Then
                 ' y restarts from i on each pass, so each word is compared with the word at the
@@ -521,7 +521,7 @@ Public Class frmEsercizioTipoRV
                     Try
                         RTB.SelectionStart = pos(0, i)             'identifica l'errore
                         RTB.SelectionLength = pos(1, i)
-                        RTB.SelectionBackColor = Color.Yellow
+                        ColoraSfondo(RTB, Color.Yellow)
                     Catch ex As Exception
 
                     End Try
@@ -554,7 +554,7 @@ Public Class frmEsercizioTipoRV
 
     Public Sub PulisciSfondo()
         RTB.SelectAll()
-        RTB.SelectionBackColor = Color.White
+        ColoraSfondo(RTB, Color.White)
         RTB.BackColor = Color.White
         RTB.SelectionLength = 0
     End Sub
@@ -618,11 +618,11 @@ Public Class frmEsercizioTipoRV
                 ' LightCoral marks the wrong word still present, Yellow the expected replacement,
                 ' and LightBlue any other change.
                 If lines2(i) = T1(3) Then       'testo errato
-                    RTB.SelectionBackColor = Color.LightCoral
+                    ColoraSfondo(RTB, Color.LightCoral)
                 ElseIf lines2(i) = T1(4) Then   'testo giusto
-                    RTB.SelectionBackColor = Color.Yellow
+                    ColoraSfondo(RTB, Color.Yellow)
                 Else
-                    RTB.SelectionBackColor = Color.LightBlue
+                    ColoraSfondo(RTB, Color.LightBlue)
                 End If
                 RTB.SelectionLength = 0
             End If
@@ -638,11 +638,11 @@ Public Class frmEsercizioTipoRV
                 RTB.SelectionStart = pos1(i) - 1             'identificale
                 RTB.SelectionLength = Len(lines1(i))
                 If lines2(i) = T1(3) Then
-                    RTB.SelectionBackColor = Color.LightCoral
+                    ColoraSfondo(RTB, Color.LightCoral)
                 ElseIf lines2(i) = T1(4) Then
-                    RTB.SelectionBackColor = Color.Yellow
+                    ColoraSfondo(RTB, Color.Yellow)
                 Else
-                    RTB.SelectionBackColor = Color.LightBlue
+                    ColoraSfondo(RTB, Color.LightBlue)
                 End If
                 RTB.SelectionLength = 0
             End If
@@ -672,7 +672,7 @@ Public Class frmEsercizioTipoRV
 
                     If pos = -1 Then Exit Do
                     L = pos + 1
-                    RTB.SelectionBackColor = Color.Cyan
+                    ColoraSfondo(RTB, Color.Cyan)
                     RTB.SelectionLength = 0
                 Loop
                 txtRisposta.Text = "Risposta corretta: " + T1(3)
@@ -693,7 +693,7 @@ Public Class frmEsercizioTipoRV
                     For x = 0 To NumeroSbagliate - 1
                         ' Only the first whole-word hit of each item is coloured.
                         pos = RTB.Find(PaSba(x), 1, Len(RTB.Text), RichTextBoxFinds.WholeWord) 'così evidenzia solo se trova l'intera parola
-                        RTB.SelectionBackColor = Color.Cyan
+                        ColoraSfondo(RTB, Color.Cyan)
                         RTB.SelectionLength = 0
                     Next
                 End If

@@ -199,7 +199,43 @@ Public Class MappeTests
             Assert.Equal("A", Lettera(13))
             Assert.Equal("M", Lettera(22))
             Assert.StartsWith("L'acqua", f.RTB2.Text)
+            f.RTB2.Select(f.RTB2.Text.IndexOf("ghiaccio"), 1)
+            Assert.Equal(Color.Yellow, SfondoSelezione(f.RTB2))
             Assert.Contains("@@@@@@@@@@@@A@@@@@@@@M", File.ReadAllText(CartellaDati & "UTENTE.4s"))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Tipo21EvidenziatoConFEM1NeFaLoSchema()
+        Dim f As frmEserciziotipoMM = Apri(13)
+        Dim a = Sub(parola As String) f.RTB.Select(f.RTB.Text.IndexOf(parola), parola.Length)
+        Dim sfondo = Function(parola As String) As Color
+                         a(parola)
+                         Return SfondoSelezione(f.RTB)
+                     End Function
+        Dim tasto = Sub(k As Keys) GetType(Control).GetMethod("OnKeyUp", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance).Invoke(f.RTB, {New KeyEventArgs(k)})
+        Try
+            ' The text comes with the central idea in green and the first level in aqua.
+            Assert.Equal(Color.LightGreen, sfondo("L'acqua"))
+            Assert.Equal(Color.Aqua, sfondo("tre stati"))
+            ' F3 (pink) with the button, F4 (yellow) with the key.
+            a("solido") : f.btnF2.PerformClick()
+            a("ghiaccio") : tasto(Keys.F4)
+            a("liquido") : f.btnF2.PerformClick()
+            a("fiumi") : tasto(Keys.F4)
+            Assert.Equal(Color.Yellow, sfondo("ghiaccio"))
+            ' M1 with nothing selected: the outline of the whole text.
+            f.RTB.Select(0, 0)
+            ConMessaggi(Sub() f.btnM1.PerformClick())
+            Assert.Empty(Messaggi)
+            Assert.Equal({"L'acqua", "--->tre stati", "--->--->solido", "--->--->--->ghiaccio", "--->--->liquido", "--->--->--->fiumi",
+                          "--->acqua salata", "--->acqua dolce", "--->usi dell'acqua"}, f.RTB.Lines.Where(Function(r) r <> ""))
+            ' Undoing the outline brings back the text with its colours.
+            f.btnAnnullaMappa.PerformClick()
+            Assert.Equal(Color.Pink, sfondo("solido"))
+            Assert.Equal(Color.Aqua, sfondo("tre stati"))
         Finally
             f.Close()
         End Try

@@ -75,6 +75,9 @@ Public Class RevisioneTests
         ConMessaggi(Sub() f.btnControlla.PerformClick())
         Assert.Equal({"Ci sono correzioni errate"}, Messaggi)
         Assert.Equal("a", Mid(OB(5), 3, 1))
+        ' The word left wrong is highlighted.
+        f.RTB.Select(f.RTB.Text.IndexOf("freda"), 5)
+        Assert.Equal(Color.Yellow, SfondoSelezione(f.RTB))
         f.Close()
     End Sub
 
