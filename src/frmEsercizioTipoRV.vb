@@ -666,12 +666,13 @@ Public Class frmEsercizioTipoRV
                 L = 0
                 Do      'finchè ci sono occorenze evidenzia
 
-                    ' Find selects each hit, so the colour applies to it, and the next search
-                    ' starts one character later.
+                    ' Each hit is selected (Find does it under Windows, not under Mono), so the
+                    ' colour applies to it, and the next search starts one character later.
                     pos = RTB.Find(txtTrova.Text, L, Len(RTB.Text), RichTextBoxFinds.WholeWord)
 
                     If pos = -1 Then Exit Do
                     L = pos + 1
+                    RTB.Select(pos, Len(txtTrova.Text))
                     ColoraSfondo(RTB, Color.Cyan)
                     RTB.SelectionLength = 0
                 Loop
@@ -693,6 +694,7 @@ Public Class frmEsercizioTipoRV
                     For x = 0 To NumeroSbagliate - 1
                         ' Only the first whole-word hit of each item is coloured.
                         pos = RTB.Find(PaSba(x), 1, Len(RTB.Text), RichTextBoxFinds.WholeWord) 'così evidenzia solo se trova l'intera parola
+                        If pos <> -1 Then RTB.Select(pos, Len(PaSba(x)))
                         ColoraSfondo(RTB, Color.Cyan)
                         RTB.SelectionLength = 0
                     Next
