@@ -15,7 +15,7 @@ Module basVisualizza
     Public Sub InitVisualizza()
         ColoreSfondo = Color.FromArgb(255, 230, 200)
         ColoreBarre = Color.FromArgb(70, 130, 180)
-        ColoreScritte = Color.FromArgb(255, 255, 255)
+        ColoreScritte = Color.FromArgb(64, 0, 64)
         SfondoRTB = Color.FromArgb(255, 255, 255)
         FontPredefinito = New Font(NomeFontPredefinito, MisuraFontPredefinito, FontStyle.Regular)
     End Sub
