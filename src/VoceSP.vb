@@ -30,8 +30,9 @@ Module VoceSP
         NomeVocePrincipale = ""
         For I As Integer = 0 To NumVoci
             NomeVoce(I) = voci(I).VoiceInfo.Name
-            ' "... Voice (it-IT, Lucia)" gives "Lucia".
-            NomeCorto(I) = NomeVoce(I).Substring(NomeVoce(I).LastIndexOf(" "c) + 1).TrimEnd(")"c)
+            ' ScegliVoce saves the name it lists, and LeggiImpostazioni looks it up among NomeVoce:
+            ' the two lists hold the same names.
+            NomeCorto(I) = NomeVoce(I)
             If NomeVocePrincipale = "" And voci(I).VoiceInfo.Culture.Name = "it-IT" Then
                 NomeVocePrincipale = NomeVoce(I)
                 intParlante = I
