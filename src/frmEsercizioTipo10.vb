@@ -148,6 +148,7 @@ Public Class frmEsercizioTipo10
             Mid(OB(Obiett), 22, 1) = Chr(64 + NumEsercizio)
             tentativi = 0
             pbProsegui.Visible = True
+            btnControlla.Visible = False
         ElseIf tentativi < MaxTentativi Then
             Segnala("Attenzione, Ci sono errori.")
             Mid(OB(Obiett), NumEsercizio, 1) = Chr(96 + tentativi)
@@ -352,11 +353,11 @@ Public Class frmEsercizioTipo10
             OldDest = Dest
         End If
 
-        ' The check button appears only while all six slots are filled.
+        ' The check button appears only while all six slots are filled, and not once PROSEGUI shows.
         If Label1a.BackColor = v And Label1b.BackColor = v And _
                 Label2a.BackColor = v And Label2b.BackColor = v And _
                 Label3a.BackColor = v And Label3b.BackColor = v Then
-            btnControlla.Visible = True
+            btnControlla.Visible = Not pbProsegui.Visible
         Else
             btnControlla.Visible = False
         End If

@@ -137,6 +137,9 @@ Public Class EserciziTests
         Su(f.P1, f.Label1a) : Su(f.P2, f.Label2a) : Su(f.P3, f.Label3a)
         Su(f.P4, f.Label1b) : Su(f.P5, f.Label2b) : Su(f.P6, f.Label3b)
         f.btnControlla.PerformClick()
+        ' A solved exercise is not checked again, even when a picture is moved in its slot.
+        Su(f.P1, f.Label1a)
+        Assert.False(f.btnControlla.Visible)
         Giusto(f, "A", f.pbProsegui)
     End Sub
 
