@@ -729,7 +729,7 @@ Public Class frmEsercizioTipoR1
     End Sub
     Sub Richiudi()
         RTB.Enabled = True
-        btnControlla.Visible = True
+        btnControlla.Visible = Not pbProsegui.Visible
         pbAllarga.Visible = True
         pbRestringi.Visible = True
         RTB.ScrollBars = RichTextBoxScrollBars.ForcedVertical

@@ -71,6 +71,9 @@ Public Class RiassuntoTests
         Assert.Empty(Messaggi)
         Assert.Equal("A", Mid(Salvato(), 13, 1))
         Assert.True(f.pbProsegui.Visible)
+        ' RICHIUDI does not bring back CONTROLLA once the result is known.
+        f.btnRichiudi.PerformClick()
+        Assert.False(f.btnControlla.Visible)
         f.Close()
     End Sub
 
