@@ -835,6 +835,7 @@ Public Class frmEserciziotipoMM
         btnM2.Enabled = False
         Label1.Text = "      Ora puoi proseguire"
         pbProsegui.Visible = True
+        btnControlla.Visible = False
 
     End Sub
 

@@ -150,6 +150,7 @@ Public Class MappeTests
             Dim albero As String = File.ReadAllText(uscita)
             Assert.Contains("GLI ASSIRI" & vbLf & "+-- dove vivevano" & vbLf & "    +-- nel nord della Mesopotamia" & vbLf, albero)
             Assert.True(f.pbProsegui.Visible)
+            Assert.False(f.btnControlla.Visible)
         Finally
             f.Close()
             File.Delete(uscita)
