@@ -1145,6 +1145,7 @@ Public Class frmEserciziotipoMM
                 ' Out of attempts is recorded as the letter after the last allowed attempt. For
                 ' example, MaxTentativi = 3 stores "D".
                 Mid(OB(Obiett), NumEsercizio, 1) = Chr(64 + MaxTentativi + 1)
+                Mid(OB(Obiett), 22, 1) = Chr(64 + NumEsercizio)
 
                 Segnala("Osserva bene il risultato corretto e poi prosegui.")
 

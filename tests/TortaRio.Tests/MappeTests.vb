@@ -125,6 +125,22 @@ Public Class MappeTests
     End Sub
 
     <Fact>
+    Public Sub Tipo11TentativiFinitiContaComeFatto()
+        Dim f As frmEserciziotipoMM = Apri(11)
+        Try
+            f.RTB.Text = "--->"
+            For k As Integer = 0 To MaxTentativi
+                ConMessaggi(Sub() f.btnControlla.PerformClick())
+                f.btnRichiudi.PerformClick()
+            Next
+            ' Given up: the letter past the attempts, and position 22 moves on to this exercise.
+            Assert.Contains("@@@@@@@@@@F@@@@@@@@@@K", File.ReadAllText(CartellaDati & "UTENTE.4s"))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
     Public Sub M2PassaLaMappaAlProgrammaCheStampaLAlbero()
         Dim f As frmEserciziotipoMM = Apri(10)
         Dim uscita As String = Path.GetTempFileName()
