@@ -305,13 +305,12 @@ Public Class frmEsercizioTipo06
         ' the picture's top-left corner. Both must fall inside a sentence for the drop to count.
         Dest = TrovaDest(sender.left + e.X, sender.top + e.Y)
         Dim n As Integer = verifica(sender)
-        ' A picture dropped outside every sentence frees any row that held its tag.
-        If n = 0 Then
-            If Label1.Tag = sender.tag Then Label1.Tag = 0 : Label1.BackColor = Color.White
-            If Label2.Tag = sender.tag Then Label2.Tag = 0 : Label2.BackColor = Color.White
-            If Label3.Tag = sender.tag Then Label3.Tag = 0 : Label3.BackColor = Color.White
-            If Label4.Tag = sender.tag Then Label4.Tag = 0 : Label4.BackColor = Color.White
-        Else
+        ' A dropped picture frees any row that held its tag, then takes the sentence it lands on.
+        If Label1.Tag = sender.tag Then Label1.Tag = 0 : Label1.BackColor = Color.White
+        If Label2.Tag = sender.tag Then Label2.Tag = 0 : Label2.BackColor = Color.White
+        If Label3.Tag = sender.tag Then Label3.Tag = 0 : Label3.BackColor = Color.White
+        If Label4.Tag = sender.tag Then Label4.Tag = 0 : Label4.BackColor = Color.White
+        If n <> 0 Then
 
             Select Case Dest
                 Case 1

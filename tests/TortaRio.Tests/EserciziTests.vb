@@ -131,6 +131,16 @@ Public Class EserciziTests
     End Sub
 
     <Fact>
+    Public Sub Tipo6UnaFraseLasciataDaUnaFiguraNonLaTienePiu()
+        Prepara(2, 7)
+        Dim f = CType(Mostra(New frmEsercizioTipo06), frmEsercizioTipo06)
+        ' P1 goes from sentence 1 on to sentence 2, where P2 then takes its place.
+        Su(f.P1, f.Label1) : Su(f.P1, f.Label2) : Su(f.P2, f.Label2) : Su(f.P3, f.Label3) : Su(f.P4, f.Label4)
+        f.btnControlla.PerformClick()
+        Assert.Equal("a", Mid(Salvato(), 7, 1))
+    End Sub
+
+    <Fact>
     Public Sub Tipo10OgniFiguraSottoIlSuoTitoloDaLaLetteraESalva()
         Prepara(4, 2)
         Dim f = CType(Mostra(New frmEsercizioTipo10), frmEsercizioTipo10)
