@@ -466,7 +466,8 @@ Public Class frmEsercizioTipoRV
         ' neither breaks a token.
         lines1 = SistemaArray(lines1)
         lines2 = SistemaArray(lines2)
-        U = UBound(lines1)
+        U = Math.Max(UBound(lines1), UBound(lines2))
+        ReDim Preserve lines1(U) 'le parole mancanti alla fine del testo dell'alunno contano come differenze
         If UBound(lines2) < U Then ReDim Preserve lines2(U) 'le parole in più del testo dell'alunno contano come differenze
         ReDim pos(1, U)
         L = 0

@@ -98,6 +98,17 @@ Public Class RevisioneTests
     End Sub
 
     <Fact>
+    Public Sub Sottotipo0TestoAccorciatoAllaFineNonPassa()
+        Dim f = Apri(16)
+        f.RTB.Text = T1(3).Replace(" e i negozi", "")
+        f.btnCorreggiErrori.PerformClick()
+        ConMessaggi(Sub() f.btnControlla.PerformClick())
+        Assert.Equal({"Ci sono correzioni errate"}, Messaggi)
+        Assert.Equal("a", Mid(OB(5), 16, 1))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub IlCorrettoreDaSuggerimentiConGliAccenti()
         Dim f = Apri(3)
         f.RTB.Text = "-- Perché la citta è bella"
