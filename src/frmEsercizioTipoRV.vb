@@ -1243,9 +1243,10 @@ Public Class frmEsercizioTipoRV
         If NErrori < 0 Then NErrori = 0
         pointer = 0       'contatore 
         i = 0       'conta le parole corrette già prese in carico
-        ' Each word is searched from where the previous one was found. Once the blanks are removed
-        ' below, lbErrate item k, lbPos item k and array slot k + 1 describe the same error, and
-        ' SelezionaErrata and TogliErrata rely on that.
+        ' Each word is searched from just past where the previous one was found, so a repeated word
+        ' gets each of its occurrences. Once the blanks are removed below, lbErrate item k, lbPos
+        ' item k and array slot k + 1 describe the same error, and SelezionaErrata and TogliErrata
+        ' rely on that.
         For l = 1 To NErrori
             Try
 
@@ -1255,9 +1256,9 @@ Public Class frmEsercizioTipoRV
                     errata(l) = ""
                     lemma(l) = ""
                 Else
-                    j = pointer
+                    j = pointer + 1
                     lbErrate.Items.Add(errata(l))   'mette nella casella le altre parole
-                    lbPos.Items.Add(j)
+                    lbPos.Items.Add(pointer)
                 End If
             Catch ex1 As Exception
                 MsgBox(ex1.Message)

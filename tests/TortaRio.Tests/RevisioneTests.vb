@@ -109,6 +109,17 @@ Public Class RevisioneTests
     End Sub
 
     <Fact>
+    Public Sub UnErroreRipetutoSostituisceQuelloScelto()
+        Dim f = Apri(3)
+        f.RTB.Text = "Il cervelo pensa, il cervelo sogna, il cervelo dorme."
+        f.btnCorreggiErrori.PerformClick()
+        f.lbErrate.SelectedIndex = 2
+        Sostituisci(f, "cervello")
+        Assert.Equal("Il cervelo pensa, il cervelo sogna, il cervello dorme.", f.RTB.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub IlCorrettoreDaSuggerimentiConGliAccenti()
         Dim f = Apri(3)
         f.RTB.Text = "-- Perché la citta è bella"
