@@ -98,6 +98,28 @@ Public Class RevisioneTests
     End Sub
 
     <Fact>
+    Public Sub Sottotipo0TestoAccorciatoAllaFineNonPassa()
+        Dim f = Apri(16)
+        f.RTB.Text = T1(3).Replace(" e i negozi", "")
+        f.btnCorreggiErrori.PerformClick()
+        ConMessaggi(Sub() f.btnControlla.PerformClick())
+        Assert.Equal({"Ci sono correzioni errate"}, Messaggi)
+        Assert.Equal("a", Mid(OB(5), 16, 1))
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub UnErroreRipetutoSostituisceQuelloScelto()
+        Dim f = Apri(3)
+        f.RTB.Text = "Il cervelo pensa, il cervelo sogna, il cervelo dorme."
+        f.btnCorreggiErrori.PerformClick()
+        f.lbErrate.SelectedIndex = 2
+        Sostituisci(f, "cervello")
+        Assert.Equal("Il cervelo pensa, il cervelo sogna, il cervello dorme.", f.RTB.Text)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub IlCorrettoreDaSuggerimentiConGliAccenti()
         Dim f = Apri(3)
         f.RTB.Text = "-- Perché la citta è bella"
