@@ -10,7 +10,9 @@ Public Class frmGestione
     End Sub
 
     Private Sub frmGestione_FormClosing(sender As Object, e As FormClosingEventArgs) Handles Me.FormClosing
-        ' With ControlBox off, ESCI is the only way out, and closing always brings back frmPW.
+        ' With ControlBox off, ESCI is the only way out, and closing always brings back frmPW and
+        ' ends the teacher's rights.
+        blnAutenticato = 0
         frmPW.Show()
         sfondo.Visible = False
     End Sub

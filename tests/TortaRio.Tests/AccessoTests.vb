@@ -88,6 +88,24 @@ Public Class AccessoTests
     End Sub
 
     <Fact>
+    Public Sub DopoLEsciDelDocenteIlDiplomaTornaAlLogin()
+        NuovaCartella()
+        Dim pw As String = Docente()
+        Dim f As frmPW = Login()
+        f.txtDocente.Text = pw
+        f.btnDocente.PerformClick()
+        CType(Forms.frmGestione, frmGestione).Button7.PerformClick()
+        NomeAlunno = "UTENTE"
+        Dim d As frmDataLuogo = Forms.frmDataLuogo
+        d.Show()
+        d.OK_Button.PerformClick()
+        CType(Forms.frmDiploma, frmDiploma).Button4.PerformClick()
+        Assert.Empty(Application.OpenForms.OfType(Of frmGestione)())
+        Assert.True(f.Visible)
+        Chiudi()
+    End Sub
+
+    <Fact>
     Public Sub UtenteCreatoAlPrimoUsoESalvatoNelSuoFile()
         NuovaCartella()
         Docente()
