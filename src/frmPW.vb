@@ -18,8 +18,9 @@ Public Class frmPW
     End Sub
 
     Private Sub frmPW_VisibleChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.VisibleChanged
-        ' Read again at each return, after the teacher's registration or a diploma's place.
-        If Visible Then ApriDocente()
+        ' Read again at each return, after the teacher's registration or a diploma's place; a return
+        ' ends the pupil's session.
+        If Visible Then ApriDocente() : blnUtente = False
     End Sub
 
     Private Sub btnAlunno_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAlunno.Click

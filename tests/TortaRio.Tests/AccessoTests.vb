@@ -161,6 +161,30 @@ Public Class AccessoTests
     End Sub
 
     <Fact>
+    Public Sub DopoTornaAlLoginLeImpostazioniNonScrivonoNelFileDellAlunno()
+        NuovaCartella()
+        Docente()
+        Assert.True(CreaUtente("Bianchi Luca", "XYZ"))
+        Dim f As frmPW = Login()
+        f.txtAlunno.Text = "XYZ"
+        f.btnAlunno.PerformClick()
+        CType(Forms.frmMenu, frmMenu).btnEsci.PerformClick()
+        Dim prima As String = File.ReadAllText(CartellaDati & "Bianchi Luca=XYZ.4s")
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               Dim s As ScegliVoce = Application.OpenForms.OfType(Of ScegliVoce)().FirstOrDefault(Function(x) x.Visible)
+                               If s Is Nothing Then Exit Sub
+                               t.Stop()
+                               s.cbVoci.SelectedIndex = 1 : s.btnPiu.PerformClick() : s.btnOK.PerformClick()
+                           End Sub
+        t.Start()
+        ConMessaggi(Sub() f.btnImpostazioni.PerformClick())
+        t.Dispose()
+        Assert.Equal(prima, File.ReadAllText(CartellaDati & "Bianchi Luca=XYZ.4s"))
+        Chiudi()
+    End Sub
+
+    <Fact>
     Public Sub ProvaLeggeIlTestoSelezionandoLeParoleESenzaEcoLegge()
         NuovaCartella()
         Dim uscita As New StringWriter
