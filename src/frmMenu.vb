@@ -8,6 +8,7 @@ Public Class frmMenu
             basStrutture.SalvaUtente(basStrutture.NomeAlunno, basStrutture.Classe)
         End If
         TortaRio.sfondo.Visible = False
+        frmStatistiche.Close()
         frmPW.Show()
         Me.Close()
     End Sub

@@ -217,6 +217,19 @@ Public Class MenuTests
     End Sub
 
     <Fact>
+    Public Sub TornandoAlLoginIRisultatiSiChiudono()
+        NuovaCartella()
+        Alunno("Mario", "pw1", 0, 0, 0, 0, 0)
+        ConFinestre(Sub()
+                        Dim m As New frmMenu
+                        m.Show()
+                        m.SceltaRisultati()
+                        m.btnEsci.PerformClick()
+                        Assert.Empty(Application.OpenForms.OfType(Of frmStatistiche)())
+                    End Sub)
+    End Sub
+
+    <Fact>
     Public Sub UtenteConTutteLeSezioniHaIlDiplomaEPuoRicominciare()
         NuovaCartella()
         Alunno("UTENTE", "", 20, 20, 20, 20, 20)
