@@ -200,9 +200,9 @@ Module basStrutture
         Return Mid(s, I - 3)
     End Function
     Public Function VerificaPWAlunno(ByVal pw As String) As String
-        ' Wildcard characters are among the invalid file-name characters, so the password cannot
-        ' widen the pattern. Dir returns only the first matching file name, without the folder.
-        If pw IsNot Nothing AndAlso pw.IndexOfAny(Path.GetInvalidFileNameChars()) >= 0 Then Return ""
+        ' Only letters and digits, as frmNuovoAlunno requires, so no wildcard can widen the pattern.
+        ' Dir returns only the first matching file name, without the folder.
+        If pw IsNot Nothing AndAlso Not pw.All(Function(ch) Char.IsLetterOrDigit(ch)) Then Return ""
         Dim pat As String = CartellaDati & "*=" & pw & ".4s"
         Return Dir(pat, FileAttribute.Normal)
     End Function

@@ -106,6 +106,20 @@ Public Class AccessoTests
     End Sub
 
     <Fact>
+    Public Sub UnaPasswordJollyERifiutata()
+        NuovaCartella()
+        Docente()
+        Assert.True(CreaUtente("Bianchi Luca", "XYZ"))
+        Dim f As frmPW = Login()
+        For Each pw As String In {"*", "???"}
+            f.txtAlunno.Text = pw
+            ConMessaggi(Sub() f.btnAlunno.PerformClick())
+        Next
+        Assert.Equal({"PASSWORD NON CORRETTA!", "PASSWORD NON CORRETTA!"}, Messaggi)
+        Chiudi()
+    End Sub
+
+    <Fact>
     Public Sub UtenteCreatoAlPrimoUsoESalvatoNelSuoFile()
         NuovaCartella()
         Docente()
