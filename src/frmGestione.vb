@@ -181,6 +181,7 @@ Public Class frmGestione
 
     Private Sub btnNuovo_Click(sender As Object, e As EventArgs) Handles btnNuovo.Click
         frmNuovoAlunno.ShowDialog()
+        frmNuovoAlunno.Dispose()
         RiempiElenco()
     End Sub
 

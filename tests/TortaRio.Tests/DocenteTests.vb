@@ -117,6 +117,23 @@ Public Class DocenteTests
     End Sub
 
     <Fact>
+    Public Sub NuovoAlunnoSiApreVuotoAncheLaSecondaVolta()
+        NuovaCartella()
+        Dim g As New frmGestione
+        g.Show()
+        Dim visti As New List(Of String)
+        For i As Integer = 1 To 2
+            ConDialogo(Sub(f)
+                           Dim n As frmNuovoAlunno = f
+                           visti.Add(n.txtCognome.Text & n.txtPW.Text & n.rbMaschio.Checked)
+                           n.txtCognome.Text = "Rossi" : n.txtPW.Text = "ABC" : n.rbFemmina.Checked = True
+                           n.btnAnnulla.PerformClick()
+                       End Sub, Sub() g.btnNuovo.PerformClick())
+        Next
+        Assert.Equal({"True", "True"}, visti)
+    End Sub
+
+    <Fact>
     Public Sub RisultatiDiUnAlunnoDalDocenteEDalMenu()
         NuovaCartella()
         ScriviAlunno(CartellaDati, "Rossi Anna_3B=ABC", "FJA", "ABCDEe@@@@@@@@@@@@@@@F", "AAAAAAAAAAAAAAAAAAAA@T")
