@@ -88,6 +88,38 @@ Public Class AccessoTests
     End Sub
 
     <Fact>
+    Public Sub DopoLEsciDelDocenteIlDiplomaTornaAlLogin()
+        NuovaCartella()
+        Dim pw As String = Docente()
+        Dim f As frmPW = Login()
+        f.txtDocente.Text = pw
+        f.btnDocente.PerformClick()
+        CType(Forms.frmGestione, frmGestione).Button7.PerformClick()
+        NomeAlunno = "UTENTE"
+        Dim d As frmDataLuogo = Forms.frmDataLuogo
+        d.Show()
+        d.OK_Button.PerformClick()
+        CType(Forms.frmDiploma, frmDiploma).Button4.PerformClick()
+        Assert.Empty(Application.OpenForms.OfType(Of frmGestione)())
+        Assert.True(f.Visible)
+        Chiudi()
+    End Sub
+
+    <Fact>
+    Public Sub UnaPasswordJollyERifiutata()
+        NuovaCartella()
+        Docente()
+        Assert.True(CreaUtente("Bianchi Luca", "XYZ"))
+        Dim f As frmPW = Login()
+        For Each pw As String In {"*", "???"}
+            f.txtAlunno.Text = pw
+            ConMessaggi(Sub() f.btnAlunno.PerformClick())
+        Next
+        Assert.Equal({"PASSWORD NON CORRETTA!", "PASSWORD NON CORRETTA!"}, Messaggi)
+        Chiudi()
+    End Sub
+
+    <Fact>
     Public Sub UtenteCreatoAlPrimoUsoESalvatoNelSuoFile()
         NuovaCartella()
         Docente()
@@ -140,6 +172,30 @@ Public Class AccessoTests
         Assert.Empty(Messaggi)
         Assert.Equal(3, VoceSP.Velocita)
         Assert.False(s.Visible)
+    End Sub
+
+    <Fact>
+    Public Sub DopoTornaAlLoginLeImpostazioniNonScrivonoNelFileDellAlunno()
+        NuovaCartella()
+        Docente()
+        Assert.True(CreaUtente("Bianchi Luca", "XYZ"))
+        Dim f As frmPW = Login()
+        f.txtAlunno.Text = "XYZ"
+        f.btnAlunno.PerformClick()
+        CType(Forms.frmMenu, frmMenu).btnEsci.PerformClick()
+        Dim prima As String = File.ReadAllText(CartellaDati & "Bianchi Luca=XYZ.4s")
+        Dim t As New Timer With {.Interval = 50}
+        AddHandler t.Tick, Sub()
+                               Dim s As ScegliVoce = Application.OpenForms.OfType(Of ScegliVoce)().FirstOrDefault(Function(x) x.Visible)
+                               If s Is Nothing Then Exit Sub
+                               t.Stop()
+                               s.cbVoci.SelectedIndex = 1 : s.btnPiu.PerformClick() : s.btnOK.PerformClick()
+                           End Sub
+        t.Start()
+        ConMessaggi(Sub() f.btnImpostazioni.PerformClick())
+        t.Dispose()
+        Assert.Equal(prima, File.ReadAllText(CartellaDati & "Bianchi Luca=XYZ.4s"))
+        Chiudi()
     End Sub
 
     <Fact>
