@@ -446,6 +446,7 @@ Public Class frmEsercizioTipo06
         Me.P2.Top = 315
         Me.P3.Top = 415
         Me.P4.Top = 515
+        P1.BringToFront() : P2.BringToFront() : P3.BringToFront() : P4.BringToFront()
         Mid(OB(Obiett), NumEsercizio, 1) = Chr(64 + MaxTentativi + 1)
         Mid(OB(Obiett), 22, 1) = Chr(64 + NumEsercizio)
         tentativi = 0
