@@ -233,7 +233,7 @@ Public Class frmEsercizioTipo13
             MyPen.DashStyle = Drawing2D.DashStyle.DashDotDot
             MyPen.Width = 3
             ' Drawing into the picture's own image keeps the green rectangle after later
-            ' refreshes. The blue and red marks are drawn on screen only and vanish on repaint.
+            ' refreshes. The blue marks are drawn on screen only and vanish on repaint.
             bmp = P1.Image
             Using g As Graphics = Graphics.FromImage(bmp)
                 g.DrawRectangle(MyPen, inizio.X, inizio.Y, W, H)
@@ -323,16 +323,18 @@ Public Class frmEsercizioTipo13
 
     Public Sub MostraRisultato()
         btnConferma.Visible = False
-        P1.Refresh()
+        Dim g As Graphics = Graphics.FromImage(P1.Image)
 
         For conta = 1 To NumCoord
             MyPen.DashStyle = Drawing2D.DashStyle.Solid
             MyPen.Color = Color.Red
             MyPen.Width = 2
             ' Each node gets a red cross reaching 20 pixels from its point in every direction.
-            P1.CreateGraphics.DrawLine(MyPen, coord(conta).X - 20, coord(conta).Y - 20, coord(conta).X + 20, coord(conta).Y + 20)
-            P1.CreateGraphics.DrawLine(MyPen, coord(conta).X - 20, coord(conta).Y + 20, coord(conta).X + 20, coord(conta).Y - 20)
+            g.DrawLine(MyPen, coord(conta).X - 20, coord(conta).Y - 20, coord(conta).X + 20, coord(conta).Y + 20)
+            g.DrawLine(MyPen, coord(conta).X - 20, coord(conta).Y + 20, coord(conta).X + 20, coord(conta).Y - 20)
         Next
+        g.Dispose()
+        P1.Refresh()
 
 
         Segnala("Osserva bene la risposta corretta, poi prosegui")
