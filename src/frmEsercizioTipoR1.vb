@@ -158,11 +158,11 @@ Public Class frmEsercizioTipoR1
 
         Dim rtf As String
         rtf = ApriRTF(T1(1))
-        RTB2.Rtf = rtf
+        CaricaEvidenziato(RTB2, rtf)
         ImmDaVisualizzare = T1(2)
         ' RTB2 keeps the untouched original shown beside the summary after a check. RTB gets a
         ' copy whose background is set to white, so that nothing counts as highlighted.
-        RTB.Rtf = RTB2.Rtf
+        RTB.Rtf = rtf
         RTB.SelectAll()
         ColoraSfondo(RTB, Color.White)
         RTB.SelectionLength = 0

@@ -66,7 +66,8 @@ Public Class RiassuntoTests
     <Fact>
     Public Sub R1EvidenziandoLeFrasiChiaveSalvaA()
         Dim f = Apri(Of frmEsercizioTipoR1)(3, 12)
-        Evidenzia(f, "città indipendenti", "le sue leggi", "la stessa lingua", "l'acropoli", "Atene e Sparta")
+        ' The last two key phrases of the file count too.
+        Evidenzia(f, "città indipendenti", "le sue leggi", "Atene e Sparta", "nacque la democrazia", "esercito forte")
         ConMessaggi(Sub() f.btnControlla.PerformClick())
         Assert.Empty(Messaggi)
         Assert.Equal("A", Mid(Salvato(), 13, 1))
