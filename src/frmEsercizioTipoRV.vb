@@ -987,6 +987,11 @@ Public Class frmEsercizioTipoRV
     Private Sub txtTrova_TextChanged(ByVal sender As Object, ByVal e As System.EventArgs) Handles txtTrova.TextChanged
         blnTrovaNuovo = True
     End Sub
+    Private Sub ToolStripButton1_Click(ByVal sender As Object, ByVal e As System.EventArgs) Handles ToolStripButton1.Click, ToolStripButton2.Click, CTutte.Click
+        ' 5 or 10 as the button reads; Tutti lists every suggestion stored.
+        basDiz.MaxSuggerimenti = If(sender Is CTutte, MassSuggerimenti, CInt(sender.Text))
+        SelezionaErrata(lbErrate.SelectedIndex)
+    End Sub
     Private Sub pbProsegui_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles pbProsegui.Click
         ScegliEsercizio(Me)
     End Sub

@@ -108,6 +108,18 @@ Public Class RevisioneTests
     End Sub
 
     <Fact>
+    Public Sub Suggerimenti5ETutti()
+        Dim f = Apri(3)
+        f.RTB.Text = "-- la citta"
+        f.Ortografia()
+        f.ToolStripButton1.PerformClick()
+        Assert.Equal(5, f.lbSuggerimenti.Items.Count)
+        f.CTutte.PerformClick()
+        Assert.True(f.lbSuggerimenti.Items.Count > 10)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub TestoPulitoETestoPiuLungoNonBloccanoIlControllo()
         ' Segna Errori on a text without errors leaves no errors to correct.
         Dim f = Apri(3)
