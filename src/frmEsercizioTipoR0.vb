@@ -45,6 +45,7 @@ Public Class frmEsercizioTipoR0
     Private Sub Form1_Load(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles MyBase.Load
 
         Me.Icon = frmPW.Icon
+        lbTipologia.ForeColor = ColoreScritte
 
         Panel1.Visible = False
         Me.Text = My.Application.Info.Title
