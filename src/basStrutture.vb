@@ -576,15 +576,17 @@ Module basStrutture
             Try
                 ' Moves the selection start past leading characters listed in SpaziInizio; any
                 ' error ends the loop.
-                If InStr(SpaziInizio, Mid(rtb.SelectedText, 1, 1)) Then rtb.SelectionStart += 1 : rtb.SelectionLength -= 1 : Continue Do
+                If rtb.SelectedText <> "" AndAlso InStr(SpaziInizio, Mid(rtb.SelectedText, 1, 1)) Then rtb.Select(rtb.SelectionStart + 1, Len(rtb.SelectedText) - 1) : Continue Do
             Catch ex As Exception
             End Try
             Exit Do
         Loop
         Do
             Try
-                ' Shrinks the selection while its last character is listed in SpaziFine.
-                If InStr(SpaziFine, Mid(rtb.SelectedText, rtb.SelectionLength)) Then rtb.SelectionLength -= 1 : Continue Do
+                ' Shrinks the selection while its last character is listed in SpaziFine. The length
+                ' comes from SelectedText, since under Mono a selection across a wrapped line has a
+                ' SelectionLength one more.
+                If rtb.SelectedText <> "" AndAlso InStr(SpaziFine, Right(rtb.SelectedText, 1)) Then rtb.SelectionLength = Len(rtb.SelectedText) - 1 : Continue Do
             Catch ex As Exception
             End Try
             Exit Do

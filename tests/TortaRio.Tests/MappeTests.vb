@@ -267,4 +267,25 @@ Public Class MappeTests
             f.Close()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub Tipo21SelezioneSullaRigaACapoSiEvidenziaConF4()
+        Dim f As frmEserciziotipoMM = Apri(13)
+        Try
+            ' "vapore acqueo" runs across the place where the line wraps; the space before it is
+            ' trimmed.
+            Dim i As Integer = f.RTB.Text.IndexOf("vapore acqueo")
+            Assert.NotEqual(f.RTB.GetLineFromCharIndex(i), f.RTB.GetLineFromCharIndex(i + 12))
+            f.RTB.Select(i - 1, 14)
+            Dim t As New Thread(Sub() f.btnF4.PerformClick()) With {.IsBackground = True}
+            t.Start()
+            Assert.True(t.Join(5000))
+            f.RTB.Select(i, 13)
+            Assert.Equal(Color.Silver, SfondoSelezione(f.RTB))
+            f.RTB.Select(i - 1, 1)
+            Assert.Equal(SfondoRTB, SfondoSelezione(f.RTB))
+        Finally
+            f.Close()
+        End Try
+    End Sub
 End Class
