@@ -64,9 +64,10 @@ Module VoceSP
 
     ''' <summary>
     ''' Reads while the word being read is selected in the RichTextBox, where the text starts at
-    ''' zeppa, and returns when the reading ends or is stopped.
+    ''' zeppa, and returns when the reading ends or is stopped, with the selection it had before.
     ''' </summary>
     Public Sub ConEco(ByVal rtb As RichTextBox, ByVal testo As String, ByVal fine As Integer)
+        Dim da As Integer = rtb.SelectionStart, lungo As Integer = Len(rtb.SelectedText)
         Prepara()
         Eco = rtb
         Dim p As Prompt = Sintesi.SpeakAsync(testo)
@@ -76,6 +77,7 @@ Module VoceSP
         End While
         Application.DoEvents()
         Eco = Nothing
+        rtb.Select(da, lungo)
     End Sub
 
     Private Sub Sintesi_SpeakProgress(ByVal sender As Object, ByVal e As SpeakProgressEventArgs) Handles Sintesi.SpeakProgress

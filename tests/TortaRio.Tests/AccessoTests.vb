@@ -153,9 +153,12 @@ Public Class AccessoTests
             s.Show()
             s.cbVoci.SelectedIndex = 1
             zeppa = 0
+            ' Each word read is selected in turn, the last one too.
+            Dim inizi As New List(Of Integer)
+            AddHandler s.rtb.SelectionChanged, Sub() inizi.Add(s.rtb.SelectionStart)
             s.Button2.PerformClick()
             Assert.Contains("VOCE: " & s.rtb.Text, uscita.ToString())
-            Assert.Equal("matura!""", s.rtb.SelectedText)
+            Assert.Contains(s.rtb.Text.LastIndexOf("matura!"), inizi)
             s.Close()
             SenzaEco("Bravo!")
             While VoceStaParlando() : Application.DoEvents() : End While

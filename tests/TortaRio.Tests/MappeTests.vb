@@ -288,4 +288,18 @@ Public Class MappeTests
             f.Close()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub PlayDueVolteRileggeLoStessoTesto()
+        Dim f As frmEserciziotipoMM = Apri(18)
+        Try
+            Dim i As Integer = f.RTB.Text.IndexOf("Il re più famoso")
+            f.RTB.Select(i, 0)
+            For k As Integer = 1 To 2
+                Assert.Contains("VOCE: " & f.RTB.Text.Substring(i), Voce(Sub() f.btnLeggi.PerformClick()))
+            Next
+        Finally
+            f.Close()
+        End Try
+    End Sub
 End Class
