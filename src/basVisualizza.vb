@@ -69,7 +69,9 @@ Module basVisualizza
     ''' RichTextBox drops when loading. Under Mono the highlights are loaded as text colours; each
     ''' run whose text colour is not the box's ForeColor then gets that colour, as the named colour
     ''' of the same components (Color.Aqua, as the forms compare with), as background through
-    ''' ColoraSfondo, which also gives its text the box's colour again.
+    ''' ColoraSfondo, which also gives its text the box's colour again. Last, the empty run that
+    ''' ColoraSfondo leaves at the head of a line, where the text typed there goes, takes the format
+    ''' of the line's first run in place of the highlight as text colour.
     ''' </summary>
     Public Sub CaricaEvidenziato(ByVal rtb As RichTextBox, ByVal rtf As String)
         If Type.GetType("Mono.Runtime") Is Nothing Then rtb.Rtf = rtf : Exit Sub
@@ -79,6 +81,13 @@ Module basVisualizza
             Dim c As Color = p(2)
             rtb.Select(p(0), p(1))
             ColoraSfondo(rtb, nomi.Concat({c}).First(Function(k) k.ToArgb() = c.ToArgb()))
+        Next
+        For n As Integer = 1 To Membro(Documento(rtb), "Lines")
+            Dim primo As Object = Membro(Membro(Documento(rtb), "GetLine", n), "tags"), pezzo As Object = primo
+            Do While Membro(pezzo, "Length") = 0 AndAlso Membro(pezzo, "Next") IsNot Nothing
+                pezzo = Membro(pezzo, "Next")
+            Loop
+            Membro(primo, "CopyFormattingFrom", pezzo)
         Next
         rtb.Select(0, 0)
     End Sub

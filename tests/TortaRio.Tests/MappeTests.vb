@@ -268,6 +268,14 @@ Public Class MappeTests
         End Try
     End Sub
 
+    ''' <summary>Highlights each word as the pupil does: selects it, then the button.</summary>
+    Private Shared Sub Evidenzia(ByVal f As frmEserciziotipoMM, ByVal tasto As ToolStripButton, ByVal ParamArray parole() As String)
+        For Each parola As String In parole
+            f.RTB.Select(f.RTB.Text.IndexOf(parola), parola.Length)
+            tasto.PerformClick()
+        Next
+    End Sub
+
     <Fact>
     Public Sub Tipo21SelezioneSullaRigaACapoSiEvidenziaConF4()
         Dim f As frmEserciziotipoMM = Apri(13)
@@ -298,6 +306,24 @@ Public Class MappeTests
             For k As Integer = 1 To 2
                 Assert.Contains("VOCE: " & f.RTB.Text.Substring(i), Voce(Sub() f.btnLeggi.PerformClick()))
             Next
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Tipo31TitoloScrittoSulloSfondoAzzurroEDiPrimoLivello()
+        Dim f As frmEserciziotipoMM = Apri(16)
+        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Try
+            ' The title is typed over the first "Titolo", a key at a time.
+            f.RTB.Select(f.RTB.Text.IndexOf("Titolo"), 6)
+            For Each c As Char In "Mesopotamia"
+                wndProc.Invoke(f.RTB, {Message.Create(f.RTB.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+            Next
+            Evidenzia(f, f.btnF2, "canali", "ziggurat", "cuneiforme", "ruota")
+            ConMessaggi(Sub() f.btnM1.PerformClick())
+            Assert.Equal({"I Sumeri", "--->Mesopotamia", "--->--->canali"}, f.RTB.Lines.Where(Function(r) r <> "").Take(3))
         Finally
             f.Close()
         End Try
