@@ -425,8 +425,9 @@ Public Class frmEserciziotipoMM
         End If
 
         Dim arrTesto() As String
-        ' RichTextBox text uses LF only, so "\n+" also drops empty lines.
-        arrTesto = Regex.Split(testo1, "\n+")
+        ' Under Mono the outline of M1 keeps its CRLF, so "[\r\n]+" splits on both and also
+        ' drops empty lines.
+        arrTesto = Regex.Split(testo1, "[\r\n]+")
 
         testo1 = ""
         For Each r As String In arrTesto

@@ -328,4 +328,21 @@ Public Class MappeTests
             f.Close()
         End Try
     End Sub
+
+    <Fact>
+    Public Sub Tipo41LaMappaHaUnNodoARigaSenzaCR()
+        Dim f As frmEserciziotipoMM = Apri(18)
+        Try
+            Evidenzia(f, f.btnF1, "territorio", "esercito")
+            Evidenzia(f, f.btnF2, "Tigri", "carri")
+            ConMessaggi(Sub()
+                            f.btnM1.PerformClick()
+                            f.btnM2.PerformClick()
+                        End Sub)
+            Assert.Equal("Gli Assiri" & vbLf & vbTab & "territorio" & vbLf & vbTab & vbTab & "Tigri" & vbLf & vbTab & "esercito" & vbLf & vbTab & vbTab & "carri" & vbLf,
+                         File.ReadAllText(Environment.GetEnvironmentVariable("temp") & "/MapTemp.txt"))
+        Finally
+            f.Close()
+        End Try
+    End Sub
 End Class
