@@ -69,9 +69,10 @@ Module basVisualizza
     ''' RichTextBox drops when loading. Under Mono the highlights are loaded as text colours; each
     ''' run whose text colour is not the box's ForeColor then gets that colour, as the named colour
     ''' of the same components (Color.Aqua, as the forms compare with), as background through
-    ''' ColoraSfondo, which also gives its text the box's colour again. Last, the empty run that
-    ''' ColoraSfondo leaves at the head of a line, where the text typed there goes, takes the format
-    ''' of the line's first run in place of the highlight as text colour.
+    ''' ColoraSfondo, which also gives its text the box's colour again. Last, the runs that Pezzi
+    ''' leaves out and still have the highlight as text colour (the empty ones that ColoraSfondo
+    ''' leaves, the line endings) get it as background in the same way, since text typed there
+    ''' takes their format.
     ''' </summary>
     Public Sub CaricaEvidenziato(ByVal rtb As RichTextBox, ByVal rtf As String)
         If Type.GetType("Mono.Runtime") Is Nothing Then rtb.Rtf = rtf : Exit Sub
@@ -82,12 +83,17 @@ Module basVisualizza
             rtb.Select(p(0), p(1))
             ColoraSfondo(rtb, nomi.Concat({c}).First(Function(k) k.ToArgb() = c.ToArgb()))
         Next
+        Dim scritta As Color = Color.FromArgb(rtb.ForeColor.R, rtb.ForeColor.G, rtb.ForeColor.B Xor 1)
         For n As Integer = 1 To Membro(Documento(rtb), "Lines")
-            Dim primo As Object = Membro(Membro(Documento(rtb), "GetLine", n), "tags"), pezzo As Object = primo
-            Do While Membro(pezzo, "Length") = 0 AndAlso Membro(pezzo, "Next") IsNot Nothing
+            Dim pezzo As Object = Membro(Membro(Documento(rtb), "GetLine", n), "tags")
+            Do While pezzo IsNot Nothing
+                Dim c As Color = Membro(pezzo, "Color")
+                If Not c.IsEmpty AndAlso c.ToArgb() <> rtb.ForeColor.ToArgb() AndAlso c.ToArgb() <> scritta.ToArgb() Then
+                    pezzo.GetType().GetProperty("BackColor").SetValue(pezzo, nomi.Concat({c}).First(Function(k) k.ToArgb() = c.ToArgb()))
+                    pezzo.GetType().GetProperty("Color").SetValue(pezzo, scritta)
+                End If
                 pezzo = Membro(pezzo, "Next")
             Loop
-            Membro(primo, "CopyFormattingFrom", pezzo)
         Next
         rtb.Select(0, 0)
     End Sub
