@@ -284,4 +284,82 @@ Public Class MappeTests
             f.Close()
         End Try
     End Sub
+
+    ''' <summary>Highlights each word as the pupil does: selects it, then the button.</summary>
+    Private Shared Sub Evidenzia(ByVal f As frmEserciziotipoMM, ByVal tasto As ToolStripButton, ByVal ParamArray parole() As String)
+        For Each parola As String In parole
+            f.RTB.Select(f.RTB.Text.IndexOf(parola), parola.Length)
+            tasto.PerformClick()
+        Next
+    End Sub
+
+    <Fact>
+    Public Sub Tipo21SelezioneSullaRigaACapoSiEvidenziaConF4()
+        Dim f As frmEserciziotipoMM = Apri(13)
+        Try
+            ' "vapore acqueo" runs across the place where the line wraps; the space before it is
+            ' trimmed.
+            Dim i As Integer = f.RTB.Text.IndexOf("vapore acqueo")
+            Assert.NotEqual(f.RTB.GetLineFromCharIndex(i), f.RTB.GetLineFromCharIndex(i + 12))
+            f.RTB.Select(i - 1, 14)
+            Dim t As New Thread(Sub() f.btnF4.PerformClick()) With {.IsBackground = True}
+            t.Start()
+            Assert.True(t.Join(5000))
+            f.RTB.Select(i, 13)
+            Assert.Equal(Color.Silver, SfondoSelezione(f.RTB))
+            f.RTB.Select(i - 1, 1)
+            Assert.Equal(SfondoRTB, SfondoSelezione(f.RTB))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub PlayDueVolteRileggeLoStessoTesto()
+        Dim f As frmEserciziotipoMM = Apri(18)
+        Try
+            Dim i As Integer = f.RTB.Text.IndexOf("Il re più famoso")
+            f.RTB.Select(i, 0)
+            For k As Integer = 1 To 2
+                Assert.Contains("VOCE: " & f.RTB.Text.Substring(i), Voce(Sub() f.btnLeggi.PerformClick()))
+            Next
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Tipo31TitoloScrittoSulloSfondoAzzurroEDiPrimoLivello()
+        Dim f As frmEserciziotipoMM = Apri(16)
+        Dim wndProc = GetType(Control).GetMethod("WndProc", Reflection.BindingFlags.NonPublic Or Reflection.BindingFlags.Instance)
+        Try
+            ' The title is typed over the first "Titolo", a key at a time.
+            f.RTB.Select(f.RTB.Text.IndexOf("Titolo"), 6)
+            For Each c As Char In "Mesopotamia"
+                wndProc.Invoke(f.RTB, {Message.Create(f.RTB.Handle, &H102, New IntPtr(AscW(c)), IntPtr.Zero)})
+            Next
+            Evidenzia(f, f.btnF2, "canali", "ziggurat", "cuneiforme", "ruota")
+            ConMessaggi(Sub() f.btnM1.PerformClick())
+            Assert.Equal({"I Sumeri", "--->Mesopotamia", "--->--->canali"}, f.RTB.Lines.Where(Function(r) r <> "").Take(3))
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub Tipo41LaMappaHaUnNodoARigaSenzaCR()
+        Dim f As frmEserciziotipoMM = Apri(18)
+        Try
+            Evidenzia(f, f.btnF1, "territorio", "esercito")
+            Evidenzia(f, f.btnF2, "Tigri", "carri")
+            ConMessaggi(Sub()
+                            f.btnM1.PerformClick()
+                            f.btnM2.PerformClick()
+                        End Sub)
+            Assert.Equal("Gli Assiri" & vbLf & vbTab & "territorio" & vbLf & vbTab & vbTab & "Tigri" & vbLf & vbTab & "esercito" & vbLf & vbTab & vbTab & "carri" & vbLf,
+                         File.ReadAllText(Environment.GetEnvironmentVariable("temp") & "/MapTemp.txt"))
+        Finally
+            f.Close()
+        End Try
+    End Sub
 End Class
