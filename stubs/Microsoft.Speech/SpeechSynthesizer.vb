@@ -64,6 +64,7 @@ Namespace Global.Microsoft.Speech.Synthesis
         Private ReadOnly blocco As New Object
         Private stato As SynthesizerState = SynthesizerState.Ready
         Private annulla As Boolean
+        Private annullamenti As Integer
         Private ReadOnly lessici As New List(Of Uri)
 
         Public Event SpeakProgress As EventHandler(Of SpeakProgressEventArgs)
@@ -103,21 +104,24 @@ Namespace Global.Microsoft.Speech.Synthesis
         End Sub
 
         Public Sub Speak(ByVal textToSpeak As String)
-            Parla(textToSpeak, New Prompt, Nothing)
+            Parla(textToSpeak, New Prompt, Nothing, Annuncia(textToSpeak))
         End Sub
 
         Public Function SpeakAsync(ByVal textToSpeak As String) As Prompt
             Dim p As New Prompt
             Dim contesto As SynchronizationContext = SynchronizationContext.Current
+            Dim g As Integer = Annuncia(textToSpeak)
             stato = SynthesizerState.Speaking
-            Dim t As New Thread(Sub() Parla(textToSpeak, p, contesto))
+            Dim t As New Thread(Sub() Parla(textToSpeak, p, contesto, g))
             t.IsBackground = True
             t.Start()
             Return p
         End Function
 
+        ''' <summary>Stops the prompt being spoken and those queued before this call.</summary>
         Public Sub SpeakAsyncCancelAll()
             annulla = True
+            annullamenti += 1
         End Sub
 
         Public Sub Pause()
@@ -129,15 +133,23 @@ Namespace Global.Microsoft.Speech.Synthesis
         End Sub
 
         ''' <summary>
-        ''' Prints the text, then walks its words at the pace that the rate gives, raising the
-        ''' events through the caller's context when it has one.
+        ''' Prints the text as it is queued, and gives the count of cancellations so far.
         ''' </summary>
-        Private Sub Parla(ByVal testo As String, ByVal p As Prompt, ByVal contesto As SynchronizationContext)
+        Private Function Annuncia(ByVal testo As String) As Integer
+            Console.WriteLine("VOCE: " & testo)
+            Console.Out.Flush()
+            Return annullamenti
+        End Function
+
+        ''' <summary>
+        ''' Walks the words of a prompt queued at cancellation count g, unless a cancellation came
+        ''' since, at the pace that the rate gives, raising the events through the caller's context
+        ''' when it has one.
+        ''' </summary>
+        Private Sub Parla(ByVal testo As String, ByVal p As Prompt, ByVal contesto As SynchronizationContext, ByVal g As Integer)
             SyncLock blocco
-                annulla = False
+                annulla = g <> annullamenti
                 stato = SynthesizerState.Speaking
-                Console.WriteLine("VOCE: " & testo)
-                Console.Out.Flush()
                 Dim pausa As Integer = Math.Max(5, 40 - 3 * Rate)
                 Dim i As Integer = 0
                 While i < testo.Length AndAlso Not annulla
