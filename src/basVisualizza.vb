@@ -38,20 +38,24 @@ Module basVisualizza
     ''' Mono's RichTextBox keeps one SelectionBackColor for the whole box (setting it colours no
     ''' character, reading it gives the last value set), while each run of its text does hold a
     ''' background colour. Under Mono these two set and read that colour of the selection, the
-    ''' way SelectionBackColor does elsewhere; a character never coloured has the box's BackColor.
+    ''' way SelectionBackColor does elsewhere; a character never coloured, and the end of the text,
+    ''' where there is no run, have the box's BackColor.
     ''' </summary>
     Public Sub ColoraSfondo(ByVal rtb As RichTextBox, ByVal colore As Color)
         If Type.GetType("Mono.Runtime") Is Nothing Then rtb.SelectionBackColor = colore : Exit Sub
         Dim doc As Object = Documento(rtb)
         Dim i() As Object = Posizione(doc, rtb.SelectionStart)
-        Dim f() As Object = Posizione(doc, rtb.SelectionStart + rtb.SelectionLength)
+        ' The end comes from SelectedText, since a selection across a line has a SelectionLength
+        ' one more; where the range crosses a line, FormatText takes the end line's count of
+        ' characters, not the place after the last one.
+        Dim f() As Object = Posizione(doc, rtb.SelectionStart + Len(rtb.SelectedText))
         ' Mono joins runs that differ only in background whenever it lays the text out again (a
         ' new width, the scroll bars), so a coloured run also gets a text colour of its own, one
         ' step off the box's ForeColor, which no eye tells apart.
         Dim testo As Color = rtb.ForeColor
         If colore.ToArgb() <> rtb.BackColor.ToArgb() Then testo = Color.FromArgb(testo.R, testo.G, testo.B Xor 1)
         Dim formato As Object = [Enum].ToObject(doc.GetType().Assembly.GetType("System.Windows.Forms.FormatSpecified"), 2 Or 8)
-        doc.GetType().GetMethod("FormatText", Interni).Invoke(doc, {i(1), i(3) + 1, f(1), f(3) + 1, Nothing, testo, colore, formato})
+        doc.GetType().GetMethod("FormatText", Interni).Invoke(doc, {i(1), i(3) + 1, f(1), f(3) + If(f(1) Is i(1), 1, 0), Nothing, testo, colore, formato})
         rtb.Invalidate()
     End Sub
 
@@ -59,6 +63,7 @@ Module basVisualizza
         If Type.GetType("Mono.Runtime") Is Nothing Then Return rtb.SelectionBackColor
         Dim p() As Object = Posizione(Documento(rtb), rtb.SelectionStart)
         Dim pezzo As Object = p(1).GetType().GetMethod("FindTag", Interni).Invoke(p(1), {p(3) + 1})
+        If pezzo Is Nothing Then Return rtb.BackColor
         Dim c As Color = pezzo.GetType().GetProperty("BackColor").GetValue(pezzo)
         If c.IsEmpty Then c = rtb.BackColor
         Return c

@@ -970,7 +970,7 @@ Public Class frmEserciziotipoMM
         Dim ParteDaLeggere As String = ""
         zeppa = RTB.SelectionStart
         inizio = RTB.SelectionStart
-        lungh = RTB.SelectionLength
+        lungh = Len(RTB.SelectedText)
 
         If RTB.SelectedText <> "" Then
             ParteDaLeggere = RTB.SelectedText

@@ -732,6 +732,7 @@ Partial Class frmEsercizioTipoR1
         Me.txtTrova.Font = New System.Drawing.Font("Segoe UI", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
         Me.txtTrova.Name = "txtTrova"
         Me.txtTrova.Size = New System.Drawing.Size(200, 40)
+        Me.txtTrova.TextBox.MinimumSize = New System.Drawing.Size(200, 0)
         '
         'TbtnZoom
         '

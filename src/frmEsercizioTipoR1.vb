@@ -265,7 +265,7 @@ Public Class frmEsercizioTipoR1
             Dim testo As String = ""
             zeppa1 = RTB.SelectionStart
             inizio = RTB.SelectionStart
-            lungh = RTB.SelectionLength
+            lungh = Len(RTB.SelectedText)
 
             If RTB.SelectedText <> "" Then
                 testo = RTB.SelectedText
@@ -293,7 +293,7 @@ Public Class frmEsercizioTipoR1
             Dim testo As String = ""
             zeppa2 = RTB2.SelectionStart
             inizio2 = RTB2.SelectionStart
-            lungh = RTB2.SelectionLength
+            lungh = Len(RTB2.SelectedText)
 
             If RTB2.SelectedText <> "" Then
                 testo = RTB2.SelectedText
@@ -491,8 +491,10 @@ Public Class frmEsercizioTipoR1
             Segnala("Fine della ricerca")
             StartFrom = 1
         Else
-            ' Starts the next search one character after this match, so the same match is not
-            ' found again.
+            ' Selects the match, which Mono's Find does not do, and starts the next search one
+            ' character after it, so the same match is not found again.
+            RTB.Select(Pos, Len(txtTrova.Text))
+            RTB.Focus()
             StartFrom = Pos + 1
         End If
     End Sub
@@ -645,7 +647,7 @@ Public Class frmEsercizioTipoR1
         ' the kept text. For example, UBound(T1) 14 gives NumParti 12 and a threshold of (10 * 7)
         ' \ 10 = 7.
         If np2 < ((NumParti - 2) * 7) \ 10 Then
-            VR = "Mancano troppi elementi importanti: trovati solo " & np2.ToString & " su " & NumParti.ToString
+            VR = "Mancano troppi elementi importanti: trovati solo " & np2.ToString & " su " & (NumParti - 2).ToString
             Segnala(VR)
             Return False
         End If

@@ -131,7 +131,7 @@ Public Class frmEsercizioTipoRV
 
         zeppa = RTB.SelectionStart
         inizio = RTB.SelectionStart
-        lungh = RTB.SelectionLength
+        lungh = Len(RTB.SelectedText)
 
         If RTB.SelectedText <> "" Then      'se c'è una selezione di testo
             stringa = RTB.SelectedText

@@ -309,6 +309,9 @@ Public Class MappeTests
             Assert.Equal(Color.Silver, SfondoSelezione(f.RTB))
             f.RTB.Select(i - 1, 1)
             Assert.Equal(SfondoRTB, SfondoSelezione(f.RTB))
+            ' Nor the comma after it.
+            f.RTB.Select(i + 13, 1)
+            Assert.Equal(SfondoRTB, SfondoSelezione(f.RTB))
         Finally
             f.Close()
         End Try
@@ -322,6 +325,20 @@ Public Class MappeTests
             f.RTB.Select(i, 0)
             For k As Integer = 1 To 2
                 Assert.Contains("VOCE: " & f.RTB.Text.Substring(i), Voce(Sub() f.btnLeggi.PerformClick()))
+            Next
+        Finally
+            f.Close()
+        End Try
+    End Sub
+
+    <Fact>
+    Public Sub LeggiRileggeLaSelezioneSullaRigaACapoSenzaAllungarla()
+        Dim f As frmEserciziotipoMM = Apri(13)
+        Try
+            f.RTB.Select(f.RTB.Text.IndexOf("vapore acqueo"), 13)
+            For k As Integer = 1 To 3
+                Assert.Contains("VOCE: vapore acqueo" & vbLf, Voce(Sub() f.btnLeggi.PerformClick()).Replace(vbCr, ""))
+                Assert.Equal("vapore acqueo", f.RTB.SelectedText)
             Next
         Finally
             f.Close()

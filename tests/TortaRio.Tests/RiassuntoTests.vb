@@ -89,6 +89,24 @@ Public Class RiassuntoTests
     End Sub
 
     <Fact>
+    Public Sub R1TroppoPocheFrasiChiaveContateSulleFrasiControllate()
+        Dim f = Apri(Of frmEsercizioTipoR1)(3, 12)
+        Evidenzia(f, "città indipendenti", "le sue leggi", "Atene e Sparta", "esercito forte")
+        ConMessaggi(Sub() f.btnControlla.PerformClick())
+        Assert.Equal({"Mancano troppi elementi importanti: trovati solo 4 su 8"}, Messaggi)
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub R1F1AllaFineDelTestoNonChiudeIlProgramma()
+        Dim f = Apri(Of frmEsercizioTipoR1)(3, 12)
+        f.RTB.Select(f.RTB.TextLength, 0)
+        f.btnEvidenzia.PerformClick()
+        Assert.Equal(f.RTB.TextLength, f.RTB.SelectionStart)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub R4TreTitoliGiustiSalvanoA()
         Dim f = Apri(Of frmEsercizioTipoR4)(2, 11)
         Clicca(f.titolo_1_2)
