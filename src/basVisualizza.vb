@@ -56,6 +56,14 @@ Module basVisualizza
         If colore.ToArgb() <> rtb.BackColor.ToArgb() Then testo = Color.FromArgb(testo.R, testo.G, testo.B Xor 1)
         Dim formato As Object = [Enum].ToObject(doc.GetType().Assembly.GetType("System.Windows.Forms.FormatSpecified"), 2 Or 8)
         doc.GetType().GetMethod("FormatText", Interni).Invoke(doc, {i(1), i(3) + 1, f(1), f(3) + If(f(1) Is i(1), 1, 0), Nothing, testo, colore, formato})
+        ' Loading an Rtf and FormatText leave side by side runs of one font and text colour,
+        ' which Mono joins only when it joins two lines while laying the text out again (a new
+        ' width), and then wraps the joined line through a run that is no longer in it, so that a
+        ' line takes the next line's runs and drawing it fails. They are joined here, in the whole
+        ' text, as Mono joins them.
+        For n As Integer = 1 To Membro(doc, "Lines")
+            Membro(Membro(doc, "GetLine", n), "Streamline", Membro(doc, "Lines"))
+        Next
         rtb.Invalidate()
     End Sub
 
@@ -110,7 +118,7 @@ Module basVisualizza
     ''' </summary>
     Public Function RtfEvidenziato(ByVal rtb As RichTextBox) As String
         If Type.GetType("Mono.Runtime") Is Nothing Then Return rtb.Rtf
-        Dim inizio As Integer = rtb.SelectionStart, lungo As Integer = rtb.SelectionLength
+        Dim inizio As Integer = rtb.SelectionStart, lungo As Integer = Len(rtb.SelectedText)
         Dim colorati As List(Of Object()) = Pezzi(rtb, "BackColor", rtb.BackColor)
         For Each p() As Object In colorati
             rtb.Select(p(0), p(1))

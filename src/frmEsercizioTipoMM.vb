@@ -500,7 +500,7 @@ Public Class frmEserciziotipoMM
 
         If RTB.SelectedText <> "" Then
             inizio = RTB.SelectionStart
-            lung = RTB.SelectionLength
+            lung = Len(RTB.SelectedText)
 
         End If
 

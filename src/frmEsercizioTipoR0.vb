@@ -237,7 +237,7 @@ Public Class frmEsercizioTipoR0
             ' caret at 10 in a 30-character text, it reads characters 11 to 30.
             zeppa = .SelectionStart
             inizio = .SelectionStart
-            lungh = .SelectionLength
+            lungh = Len(.SelectedText)
 
             If .SelectedText <> "" Then
                 tmp = .SelectedText

@@ -216,7 +216,7 @@ Public Class frmEsercizioTipoR4
         X = ""
         zeppa = RTB.SelectionStart
         inizio = RTB.SelectionStart
-        lungh = RTB.SelectionLength
+        lungh = Len(RTB.SelectedText)
         If RTB.SelectedText <> "" Then
             X = RTB.SelectedText
         Else

@@ -253,6 +253,10 @@ Public Class MappeTests
             f.btnAnnullaMappa.PerformClick()
             Assert.Equal(Color.Pink, sfondo("solido"))
             Assert.Equal(Color.Aqua, sfondo("tre stati"))
+            ' M1 on a selection across lines: what is highlighted inside it, and nothing after it.
+            f.RTB.Select(0, f.RTB.Text.IndexOf("liquido"))
+            ConMessaggi(Sub() f.btnM1.PerformClick())
+            Assert.Equal({"L'acqua", "--->tre stati", "--->--->solido", "--->--->--->ghiaccio"}, f.RTB.Lines.Where(Function(r) r <> ""))
         Finally
             f.Close()
         End Try

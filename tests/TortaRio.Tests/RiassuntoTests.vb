@@ -98,12 +98,49 @@ Public Class RiassuntoTests
     End Sub
 
     <Fact>
+    Public Sub R1IlTestoEvidenziatoSiRidisegnaAMetaLarghezza()
+        Dim f = Apri(Of frmEsercizioTipoR1)(3, 12)
+        Dim errore As Exception = Nothing
+        Dim h As Threading.ThreadExceptionEventHandler = Sub(s, e) errore = e.Exception
+        AddHandler Application.ThreadException, h
+        Evidenzia(f, "nacque la democrazia")
+        ConMessaggi(Sub() f.btnControlla.PerformClick())
+        f.RTB.Refresh()
+        RemoveHandler Application.ThreadException, h
+        Assert.Null(errore)
+        ' The highlight is still there, beside the answer.
+        f.RTB.Select(f.RTB.Text.IndexOf("nacque la democrazia"), 20)
+        Assert.NotEqual(SfondoRTB, SfondoSelezione(f.RTB))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub R1F1AllaFineDelTestoNonChiudeIlProgramma()
         Dim f = Apri(Of frmEsercizioTipoR1)(3, 12)
         f.RTB.Select(f.RTB.TextLength, 0)
         f.btnEvidenzia.PerformClick()
         Assert.Equal(f.RTB.TextLength, f.RTB.SelectionStart)
         f.Close()
+    End Sub
+
+    ''' <summary>Selects the words, which cross the place where the line wraps, and reads them three times.</summary>
+    Private Sub LeggiTreVolte(ByVal f As Form, ByVal rtb As RichTextBox, ByVal parole As String, ByVal leggi As Action)
+        Dim i As Integer = rtb.Text.IndexOf(parole)
+        Assert.NotEqual(rtb.GetLineFromCharIndex(i), rtb.GetLineFromCharIndex(i + parole.Length - 1))
+        rtb.Select(i, parole.Length)
+        For k As Integer = 1 To 3
+            leggi()
+            Assert.Equal(parole, rtb.SelectedText)
+        Next
+        f.Close()
+    End Sub
+
+    <Fact>
+    Public Sub R4ER0RileggonoLaSelezioneSullaRigaACapoSenzaAllungarla()
+        Dim r4 = Apri(Of frmEsercizioTipoR4)(2, 11)
+        LeggiTreVolte(r4, r4.RTB1, "vano segue", AddressOf r4.Leggi)
+        Dim r0 = Apri(Of frmEsercizioTipoR0)(3, 5)
+        LeggiTreVolte(r0, r0.RTB1, " lati della via", AddressOf r0.Leggi)
     End Sub
 
     <Fact>
