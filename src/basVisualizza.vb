@@ -39,7 +39,7 @@ Module basVisualizza
     ''' character, reading it gives the last value set), while each run of its text does hold a
     ''' background colour. Under Mono these two set and read that colour of the selection, the
     ''' way SelectionBackColor does elsewhere; a character never coloured, and the end of the text,
-    ''' where there is no run, have the box's BackColor.
+    ''' where the run is empty, have the box's BackColor.
     ''' </summary>
     Public Sub ColoraSfondo(ByVal rtb As RichTextBox, ByVal colore As Color)
         If Type.GetType("Mono.Runtime") Is Nothing Then rtb.SelectionBackColor = colore : Exit Sub
@@ -69,9 +69,9 @@ Module basVisualizza
 
     Public Function SfondoSelezione(ByVal rtb As RichTextBox) As Color
         If Type.GetType("Mono.Runtime") Is Nothing Then Return rtb.SelectionBackColor
-        Dim p() As Object = Posizione(Documento(rtb), rtb.SelectionStart)
-        Dim pezzo As Object = p(1).GetType().GetMethod("FindTag", Interni).Invoke(p(1), {p(3) + 1})
-        If pezzo Is Nothing Then Return rtb.BackColor
+        ' The run that holds the character, as Posizione finds it: Mono's Line.FindTag reads the
+        ' last character of a wrapped line in the run before it.
+        Dim pezzo As Object = Posizione(Documento(rtb), rtb.SelectionStart)(2)
         Dim c As Color = pezzo.GetType().GetProperty("BackColor").GetValue(pezzo)
         If c.IsEmpty Then c = rtb.BackColor
         Return c

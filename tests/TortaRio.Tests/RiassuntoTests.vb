@@ -98,6 +98,16 @@ Public Class RiassuntoTests
     End Sub
 
     <Fact>
+    Public Sub R1UnaSelezioneCheFinisceDoveLaRigaVaACapoSiConta()
+        Dim f = Apri(Of frmEsercizioTipoR1)(3, 12)
+        ' "in guerra" ends the line that wraps before "tra loro".
+        Evidenzia(f, "in guerra", "nacque la democrazia", "esercito forte")
+        ConMessaggi(Sub() f.btnControlla.PerformClick())
+        Assert.Equal({"Mancano troppi elementi importanti: trovati solo 2 su 8"}, Messaggi)
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub R1IlTestoEvidenziatoSiRidisegnaAMetaLarghezza()
         Dim f = Apri(Of frmEsercizioTipoR1)(3, 12)
         Dim errore As Exception = Nothing
