@@ -20,7 +20,7 @@ Module PDF
         Using image
             ' At 72 dpi
             page.Width = (image.Width * 72) / image.HorizontalResolution
-            page.Height = (image.Height * 72) / image.HorizontalResolution
+            page.Height = (image.Height * 72) / image.VerticalResolution
             gfx = XGraphics.FromPdfPage(page)
             gfx.DrawImage(image, 0, 0, page.Width, page.Height)
         End Using
@@ -54,7 +54,7 @@ Module PDF
         Using image = XImage.FromFile(FilTemp)
             ' At 72 dpi
             page.Width = (image.Width * 72) / image.HorizontalResolution
-            page.Height = (image.Height * 72) / image.HorizontalResolution
+            page.Height = (image.Height * 72) / image.VerticalResolution
             Dim gfx = XGraphics.FromPdfPage(page)
             gfx.DrawImage(image, 0, 0, page.Width, page.Height)
         End Using
