@@ -21,6 +21,8 @@ Friend Class ScegliVoce
 	Dim oNomeFontPredefinito As String = basApiLeggiXme.NomeFontPredefinito
 	Dim oMisuraFontPredefinito As Single = basApiLeggiXme.MisuraFontPredefinito
 	Dim oNomeVocePrincipale As String = basApiLeggiXme.NomeVocePrincipale
+	Dim oParlante As String = basApiLeggiXme.Parlante
+	Dim oIntParlante As Integer = basApiLeggiXme.intParlante
 
 	Dim oVelocita As Integer = VoceSP.Velocita
 	Dim fontRTB As New FontDialog
@@ -186,6 +188,8 @@ Friend Class ScegliVoce
 			basApiLeggiXme.NomeFontPredefinito = oNomeFontPredefinito
 			basApiLeggiXme.MisuraFontPredefinito = oMisuraFontPredefinito
 			basApiLeggiXme.NomeVocePrincipale = oNomeVocePrincipale
+			basApiLeggiXme.Parlante = oParlante
+			basApiLeggiXme.intParlante = oIntParlante
 			VoceSP.Velocita = oVelocita
 
 			Me.Close()
@@ -297,6 +301,7 @@ Friend Class ScegliVoce
 		Try
 			basStrutture.SalvaUtente(basStrutture.NomeAlunno, basStrutture.Classe)
 		Catch ex As Exception
+			MsgBox(ex.Message, 16,)
 		End Try
 		VoceSP.Velocita = i
 
