@@ -11,15 +11,19 @@ Module basImpostazioni
     Sub LeggiImpostazioni()
         ChDrive(My.Application.Info.DirectoryPath)
         ChDir(My.Application.Info.DirectoryPath)
-        If Not File.Exists(PercorsoOrtografici & "\Project_4S.cfg") Then
-            ScegliVoce.ShowDialog()
+        If PercorsoOrtografici <> "" Then
+            If Not File.Exists(PercorsoOrtografici & "\Project_4S.cfg") Then
+                ScegliVoce.ShowDialog()
+            End If
+            Using sr As New StreamReader(PercorsoOrtografici & "\Project_4S.cfg", False)
+                Dim vvoce As String = sr.ReadLine
+                ' An empty voice line keeps the voice found by InitVoce.
+                If vvoce <> "" Then NomeVocePrincipale = vvoce
+                Velocita = CInt(sr.ReadLine)
+                NomeFontPredefinito = sr.ReadLine
+                MisuraFontPredefinito = CSng(sr.ReadLine)
+            End Using
         End If
-        Using sr As New StreamReader(PercorsoOrtografici & "\Project_4S.cfg", False)
-            NomeVocePrincipale = sr.ReadLine
-            Velocita = CInt(sr.ReadLine)
-            NomeFontPredefinito = sr.ReadLine
-            MisuraFontPredefinito = CSng(sr.ReadLine)
-        End Using
         If NomeFontPredefinito = "" Then NomeFontPredefinito = "Verdana"
         If MisuraFontPredefinito < 8 Or MisuraFontPredefinito > 36 Then MisuraFontPredefinito = 14
         FontPredefinito = New Font(NomeFontPredefinito, MisuraFontPredefinito, FontStyle.Regular)
@@ -60,11 +64,7 @@ Module basImpostazioni
         If PercorsoOrtografici = "" Then
             MsgBox("Non trovo i dizionari ortografici", MsgBoxStyle.Critical)
         End If
-        ' Keeps the voice found by InitVoce, so an empty voice line in the file does not leave it
-        ' blank.
-        Dim vvoce As String = NomeVocePrincipale
         LeggiImpostazioni()
-        If NomeVocePrincipale = "" Then NomeVocePrincipale = vvoce
         CreaPercorsoClipart()
         CreaPercorsoSuoni()
         Clipboard.Clear()
