@@ -356,8 +356,8 @@ Module basStrutture
         NomeDocente = LineInput(NumFile)
         Luogo = LineInput(NumFile)
         prima = LineInput(NumFile)
-        Provincia = CInt(prima)
         Try
+            Provincia = CInt(prima)
             ' The fourth line is the user counter in hex, as SalvaDocente writes it. If it cannot
             ' be read, the third line is taken as the counter instead and no province is selected.
             UltimoUtente = Val("&H" & LineInput(NumFile))

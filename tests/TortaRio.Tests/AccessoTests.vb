@@ -45,6 +45,10 @@ Public Class AccessoTests
         Assert.True(CType(Forms.frmPW, Form).Visible)
         ConMessaggi(Sub() Assert.True(ControllaPW(NomeDocente, Luogo, pw)))
         Chiudi()
+        ' The older layout holds the counter, in hex, on the third line.
+        File.WriteAllLines(Percorso & "\dx.n", {"Rossi Maria", "Roma", "1A"})
+        ApriDocente()
+        Assert.Equal(26, UltimoUtente)
     End Sub
 
     <Fact>
