@@ -74,6 +74,7 @@ Module basSuggerimenti
         Try
             My.Forms.frmVideo.ShowDialog()
         Catch ex As Exception
+            MsgBox(ex.Message, MsgBoxStyle.Exclamation)
         End Try
     End Sub
 
