@@ -36,9 +36,9 @@ Public Class frmConsegna
 
     Private Sub btnConsegna_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnConsegna.Click
 
-        ' The parts are joined without separators. Label2 is empty when every error was flagged,
-        ' so it adds no text.
-        Dim testo As String = lblConsegna.Text & Label1.Text & Label2.Text
+        ' The title is read first and the parts are joined with spaces. Label2 and Label3 are empty
+        ' when every error was flagged, so they add no text.
+        Dim testo As String = Label1.Text & " " & lblConsegna.Text & " " & Label2.Text & " " & Label3.Text
         testo = testo.Replace("M1", "emme uno")
         testo = testo.Replace("M2", "emme due")
         ' The longest arrow run is replaced first, or "→ → →" would be read as "freccia freccia

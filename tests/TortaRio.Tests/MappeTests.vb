@@ -209,7 +209,7 @@ Public Class MappeTests
                                                    If TypeOf d Is frmConsegna Then letto = Voce(Sub() CType(d, frmConsegna).btnConsegna.PerformClick())
                                                End Sub)
         Try
-            Assert.Contains("VOCE: Leggi il testo con attenzione.", letto)
+            Assert.Contains("VOCE: CONSEGNA Leggi il testo con attenzione.", letto)
             Assert.Contains("cliccando sul tasto emme uno", letto)
             Assert.StartsWith("L'acqua", f.RTB.Text)
             ConMessaggi(Sub() f.btnControlla.PerformClick())
