@@ -47,7 +47,7 @@ Public Class frmDiploma
 
         img = New Bitmap(Wth, Hgt)
         Dim g As Graphics = Graphics.FromImage(img)
-        g.CopyFromScreen(X, Y, Wth, Hgt, FSize, CopyPixelOperation.MergeCopy)
+        g.CopyFromScreen(Me.Left + X, Me.Top + Y, 0, 0, FSize, CopyPixelOperation.MergeCopy)
         g.Dispose()
 
         'copia immagine negli appunti
@@ -75,6 +75,8 @@ Public Class frmDiploma
         ' The source rectangle starts at the client area's offset inside the window, which skips
         ' the border and title bar that DrawToBitmap includes.
         g.DrawImage(BackImage, 0, 0, New Rectangle(X, Y, Wth, Hgt), GraphicsUnit.Pixel)
+        g.Dispose()
+        BackImage.Dispose()
 
         'restituisco il risultato
         Return PicImage
@@ -172,7 +174,7 @@ Public Class frmDiploma
 
         img.SetResolution(100, 100)
 
-        g.FillRectangle(brush, 0, 0, Larg, Alt)
+        g.FillRectangle(Brushes.White, 0, 0, Larg, Alt)
 
         Try
             ' Any drawing error is swallowed and the filled bitmap is returned as it is.
@@ -220,6 +222,7 @@ Public Class frmDiploma
         g = Graphics.FromImage(image1)
         g.DrawString(lblNome.Text, font, brush, (PB.Width - lblNome.Width) / 2 * perximmagineW, (lblNome.Top - lblNome.Height) * perximmagineH)
 
+        font.Dispose()
         font = New Font("Palatino Linotype", 18, FontStyle.Regular)
 
         ' The 20 and 90 are subtracted after scaling, so they count in image pixels.
@@ -227,6 +230,9 @@ Public Class frmDiploma
         g.DrawString(lblLuogo.Text, font, brush, lblLuogo.Left * perximmagineW - 20, lblLuogo.Top * perximmagineH - 90)
 
         PB.Image = image1
+        g.Dispose()
+        font.Dispose()
+        brush.Dispose()
     End Sub
 
     Private Sub frmPDF_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
