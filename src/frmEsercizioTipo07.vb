@@ -120,10 +120,14 @@ Public Class frmEsercizioTipo07
 
         ' T1(2) to T1(5) name the four picture resources, T1(6) holds the Tag of the right one,
         ' and T1(1) is the sentence read by cmdLeggi.
-        CaricaImmagine(P1, T1(2))
-        CaricaImmagine(P2, T1(3))
-        CaricaImmagine(P3, T1(4))
-        CaricaImmagine(P4, T1(5))
+        CaricaImmagine(P1, T1(1 + h(1)))
+        CaricaImmagine(P2, T1(1 + h(2)))
+        CaricaImmagine(P3, T1(1 + h(3)))
+        CaricaImmagine(P4, T1(1 + h(4)))
+        P1.Tag = CStr(h(1))
+        P2.Tag = CStr(h(2))
+        P3.Tag = CStr(h(3))
+        P4.Tag = CStr(h(4))
         ' Centres each picture on x = 500 using integer division. A 60-pixel image gets Left 470.
         P1.Left = PosIniziale - P1.Width \ 2
         P2.Left = PosIniziale - P2.Width \ 2

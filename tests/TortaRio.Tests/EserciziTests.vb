@@ -55,6 +55,11 @@ Public Class EserciziTests
         Mouse(p, "OnMouseUp", MouseButtons.Left, gx, gy)
     End Sub
 
+    ''' <summary>The first of the boxes whose Tag is, or is not, the right answer T1(6).</summary>
+    Private Function Figura(ByVal giusta As Boolean, ByVal ParamArray p() As PictureBox) As PictureBox
+        Return p.First(Function(x) (CStr(x.Tag) = T1(6)) = giusta)
+    End Function
+
     Private Sub Su(ByVal p As PictureBox, ByVal l As Label)
         Trascina(p, l.Left + 10, l.Top + 5)
     End Sub
@@ -89,11 +94,11 @@ Public Class EserciziTests
     Public Sub Tipo7UnErroreDaLaMinuscolaPoiLaMaiuscola()
         Prepara(1, 12)
         Dim f = CType(Mostra(New frmEsercizioTipo07), frmEsercizioTipo07)
-        Clicca(f.P2)
+        Clicca(Figura(False, f.P1, f.P2, f.P3, f.P4))
         f.btnControlla.PerformClick()
         Assert.Equal("a", Mid(Salvato(), 12, 1))
         Assert.False(f.pbProsegui.Visible)
-        Clicca(f.P1)
+        Clicca(Figura(True, f.P1, f.P2, f.P3, f.P4))
         f.btnControlla.PerformClick()
         Giusto(f, "B", f.pbProsegui)
     End Sub
