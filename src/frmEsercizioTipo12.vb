@@ -206,10 +206,14 @@ Public Class frmEsercizioTipo12
         MettiNumero(NumEsercizio)
         lblMessaggio.Text = T1(1)
 
-        CaricaImmagine(P1, T1(2))
-        CaricaImmagine(P2, T1(3))
-        CaricaImmagine(P3, T1(4))
-        CaricaImmagine(P4, T1(5))
+        CaricaImmagine(P1, T1(1 + h(1)))
+        CaricaImmagine(P2, T1(1 + h(2)))
+        CaricaImmagine(P3, T1(1 + h(3)))
+        CaricaImmagine(P4, T1(1 + h(4)))
+        P1.Tag = CStr(h(1))
+        P2.Tag = CStr(h(2))
+        P3.Tag = CStr(h(3))
+        P4.Tag = CStr(h(4))
     End Sub
 
     Public Sub CaricaImmagine(ByVal p As PictureBox, ByVal i As String)
@@ -313,7 +317,7 @@ Public Class frmEsercizioTipo12
 
         ' ciclo mescolamento
         For indice = 1 To 10
-            causale = k.Next(3)
+            causale = k.Next(4)
             Select Case causale
                 Case 0
                     tmp = h(1)
@@ -327,6 +331,10 @@ Public Class frmEsercizioTipo12
                     tmp = h(3)
                     h(3) = h(2)
                     h(2) = tmp
+                Case 3
+                    tmp = h(1)
+                    h(1) = h(4)
+                    h(4) = tmp
             End Select
         Next
     End Sub

@@ -107,7 +107,7 @@ Public Class EserciziTests
     Public Sub Tipo12LaFiguraGiustaDaLaLetteraESalva()
         Prepara(2, 2)
         Dim f = CType(Mostra(New frmEsercizioTipo12), frmEsercizioTipo12)
-        Clicca(f.P2)
+        Clicca(Figura(True, f.P1, f.P2, f.P3, f.P4))
         f.btnControlla.PerformClick()
         Giusto(f, "A", f.pbProsegui)
     End Sub
