@@ -251,7 +251,7 @@ Public Class frmEsercizioTipoR0
                 ' The selection is put back as it was before reading.
                 .SelectionStart = inizio
                 .SelectionLength = lungh
-                Me.Text = inizio
+                Me.Text = My.Application.Info.Title
                 .SelectionStart = inizio
             End If
         End With

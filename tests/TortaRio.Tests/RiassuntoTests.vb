@@ -32,6 +32,9 @@ Public Class RiassuntoTests
     <Fact>
     Public Sub R0TecnicaGiustaERiscritturaSalvanoA()
         Dim f = Apri(Of frmEsercizioTipoR0)(3, 1)
+        Dim titolo As String = f.Text
+        f.cmdLeggi.PerformClick()
+        Assert.Equal(titolo, f.Text)
         f.rb2.PerformClick()
         f.RTB2.Text = "Gli antichi Romani adoravano  molti dèi ."
         f.btnControlla.PerformClick()
