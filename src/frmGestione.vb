@@ -192,6 +192,14 @@ Public Class frmGestione
     Private Sub btnArchivio_Click(sender As Object, e As EventArgs) Handles btnArchivio.Click
 
         If blnDati Then
+            If (Not IO.Directory.Exists(CartellaArchivio)) Then
+                Try
+                    IO.Directory.CreateDirectory(CartellaArchivio)
+                Catch ex As Exception
+                    MsgBox("Problemi nella creazione della cartella Archivio", MsgBoxStyle.Critical)
+                    Exit Sub
+                End Try
+            End If
             btnArchivio.Text = "Torna ai Dati"
             btnSpostaInArchivio.Text = "Sposta in Dati"
             Label1.Text = "Project 4s - Gestione Archivio"
