@@ -67,7 +67,8 @@ Public Class frmNuovoAlunno
             End If
         End If
         'nomi gia' esistenti
-        If cbNomi.FindString(NomeUtente) <> -1 Then
+        ' The list holds file names, "nome=PW", so a name is matched up to its "=".
+        If cbNomi.FindString(NomeUtente & "=") <> -1 Then
             MsgBox("Nome già in elenco", MsgBoxStyle.Critical)
             Return False
         End If
@@ -80,7 +81,11 @@ Public Class frmNuovoAlunno
             Sesso = "F"
         End If
         'Controlla formalita' età dell'Alunno
-        a = CInt(txtAnni.Text)
+        Try
+            a = CInt(txtAnni.Text)
+        Catch ex As OverflowException
+            a = 0
+        End Try
         If a < 8 Or a > 14 Then
             MsgBox("L'età deve essere compresa tra gli 8 e i 14 anni", MsgBoxStyle.Critical)
             Return False
@@ -134,11 +139,17 @@ Public Class frmNuovoAlunno
         e.Graphics.TextRenderingHint = System.Drawing.Text.TextRenderingHint.AntiAlias
         Dim cb As ComboBox = TryCast(sender, ComboBox)
         If (e.State And DrawItemState.Selected) = DrawItemState.Selected Then
-            e.Graphics.FillRectangle(New System.Drawing.SolidBrush(Color.Bisque), e.Bounds)
+            Using br As New System.Drawing.SolidBrush(Color.Bisque)
+                e.Graphics.FillRectangle(br, e.Bounds)
+            End Using
         Else
-            e.Graphics.FillRectangle(New System.Drawing.SolidBrush(cb.BackColor), e.Bounds)
+            Using br As New System.Drawing.SolidBrush(cb.BackColor)
+                e.Graphics.FillRectangle(br, e.Bounds)
+            End Using
         End If
-        e.Graphics.DrawString(cb.Items(e.Index).ToString, e.Font, New SolidBrush(cb.ForeColor), New Point(e.Bounds.X, e.Bounds.Y))
+        Using fb As New SolidBrush(cb.ForeColor)
+            e.Graphics.DrawString(cb.Items(e.Index).ToString, e.Font, fb, New Point(e.Bounds.X, e.Bounds.Y))
+        End Using
         e.DrawFocusRectangle()
     End Sub
 

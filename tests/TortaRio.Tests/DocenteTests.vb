@@ -114,6 +114,10 @@ Public Class DocenteTests
         Next
         Assert.False(f.IsDisposed)
         Assert.Single(Directory.GetFiles(CartellaDati))
+        ' A name that only begins like one in the list is another pupil's.
+        f.txtCognome.Text = "Verdi" : f.txtNome.Text = "Lu"
+        ConMessaggi(Sub() f.OK_Button.PerformClick())
+        Assert.True(File.Exists(CartellaDati & "Verdi Lu=.4s"))
     End Sub
 
     <Fact>
