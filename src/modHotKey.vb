@@ -39,8 +39,8 @@ Module modHotKey
     Public Declare Function GetWindowThreadProcessId Lib "user32.dll" (ByVal hwnd As IntPtr, ByRef lpdwProcessID As Integer) As Integer
 
     Public Const Freccia = "--->"
-    Public bln64bit As Boolean = getOSArchitectureLegacy() <> 0
-    Private Declare Sub keybd_event Lib "user32" (ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As Long, ByVal dwExtraInfo As Long)
+    Public bln64bit As Boolean = getOSArchitectureLegacy() = 64
+    Private Declare Sub keybd_event Lib "user32" (ByVal bVk As Byte, ByVal bScan As Byte, ByVal dwFlags As Integer, ByVal dwExtraInfo As IntPtr)
     Public Sub ShowDesktop()
         ' ho spaventato l'antivirus AVAST
         ' il tasto è apertura/chiusura menù Start (Windows)
@@ -48,10 +48,11 @@ Module modHotKey
         Dim cKeyEvent_Win As Integer = &H5B
         ' The Windows key must be down while M is pressed. Win+M minimizes all windows, and
         ' releasing the key afterwards ends the combination.
-        keybd_event(cKeyEvent_Win, 0, 0&, 0&)
+        keybd_event(cKeyEvent_Win, 0, 0, IntPtr.Zero)
         ' Windows squeezed
-        keybd_event(&H4D, 0, 0&, 0&)
-        keybd_event(cKeyEvent_Win, 0, cKeyEventF_KeyUp, 0&)
+        keybd_event(&H4D, 0, 0, IntPtr.Zero)
+        keybd_event(&H4D, 0, cKeyEventF_KeyUp, IntPtr.Zero)
+        keybd_event(cKeyEvent_Win, 0, cKeyEventF_KeyUp, IntPtr.Zero)
     End Sub
     ''' <summary>
     ''' Returns 32 when PROCESSOR_ARCHITECTURE is missing or starts with "x86" (any case), otherwise
@@ -71,7 +72,7 @@ Module modHotKey
     Public Function SaveTextToFile(ByVal strData As String, _
                      ByVal FullPath As String) As Boolean
         Dim bAns As Boolean = False
-        Dim objReader As System.IO.StreamWriter
+        Dim objReader As System.IO.StreamWriter = Nothing
         Dim strPath = ""
         Try
             objReader = New System.IO.StreamWriter(FullPath)
@@ -80,6 +81,8 @@ Module modHotKey
             bAns = True
         Catch Ex As Exception
             MsgBox(Ex.Message)
+        Finally
+            If objReader IsNot Nothing Then objReader.Close()
         End Try
         Return bAns
     End Function
