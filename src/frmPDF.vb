@@ -263,8 +263,7 @@ Public Class frmPDF
         bmpImage = New Bitmap(screenWidth, screenHeight)
         graphimage = Graphics.FromImage(bmpImage)
 
-        ' The source corner is the screen origin, not the form's position.
-        graphimage.CopyFromScreen(startX, startY, screenWidth, screenHeight, dimensioni, CopyPixelOperation.MergeCopy)
+        graphimage.CopyFromScreen(Me.Left + startX, Me.Top + startY, 0, 0, dimensioni, CopyPixelOperation.MergeCopy)
         graphimage.Dispose()
         ' The captured image is also placed on the clipboard, replacing its contents.
         Clipboard.SetImage(bmpImage)
@@ -308,6 +307,8 @@ Public Class frmPDF
 
 
         G.DrawImage(bmp, 0, 0, New Rectangle(dx, dy, pnlw, pnlh), GraphicsUnit.Pixel)
+        G.Dispose()
+        bmp2.Dispose()
 
 
         Return bmp
