@@ -1120,7 +1120,7 @@ Public Class frmEsercizioTipoRV
         Dim c As Integer = 0        'Contatore carattere iniziale della parola da controllare
         Dim l As Integer = 0
         Dim U As Integer = 0
-        Dim pippo As Integer = 0
+        Dim k As Integer = 0
         Dim FF As String = ""
         Dim FS As String = ""
         Dim stream As Integer
@@ -1187,9 +1187,9 @@ Public Class frmEsercizioTipoRV
         ' blank, so "y" moves into slot 2, slot 3 is cleared and Nords becomes 2.
         For L = NErrori - 1 To 1 Step -1    'sono 0 quelle irregolari da saltare
             If lemma(L) = "" Then       'Sono quelle che il correttore non ha individuato perchè nella prima pagina
-                For pippo = L To NErrori - 1    'Slitta avanti finchè ritrova una parola
-                    lemma(pippo) = lemma(pippo + 1)
-                    errata(pippo) = errata(pippo + 1)
+                For k = L To NErrori - 1    'Slitta avanti finchè ritrova una parola
+                    lemma(k) = lemma(k + 1)
+                    errata(k) = errata(k + 1)
                 Next
                 Nords = Nords - 1
                 lemma(NErrori) = ""
