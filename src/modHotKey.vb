@@ -72,17 +72,17 @@ Module modHotKey
     Public Function SaveTextToFile(ByVal strData As String, _
                      ByVal FullPath As String) As Boolean
         Dim bAns As Boolean = False
-        Dim objReader As System.IO.StreamWriter = Nothing
+        Dim objWriter As System.IO.StreamWriter = Nothing
         Dim strPath = ""
         Try
-            objReader = New System.IO.StreamWriter(FullPath)
-            objReader.Write(strData)
-            objReader.Close()
+            objWriter = New System.IO.StreamWriter(FullPath)
+            objWriter.Write(strData)
+            objWriter.Close()
             bAns = True
         Catch Ex As Exception
             MsgBox(Ex.Message)
         Finally
-            If objReader IsNot Nothing Then objReader.Close()
+            If objWriter IsNot Nothing Then objWriter.Close()
         End Try
         Return bAns
     End Function
