@@ -8,7 +8,7 @@ Public Class frmDiploma
     Dim image1 As Bitmap
     Dim percorso As String = My.Application.Info.DirectoryPath
 
-    Private Sub frmPDF_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
+    Private Sub frmDiploma_FormClosing(ByVal sender As Object, ByVal e As System.Windows.Forms.FormClosingEventArgs) Handles Me.FormClosing
 
         ' Closing always reopens a screen: management when authenticated, otherwise the login form
         ' with the background.
@@ -235,7 +235,7 @@ Public Class frmDiploma
         brush.Dispose()
     End Sub
 
-    Private Sub frmPDF_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
+    Private Sub frmDiploma_Resize(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Resize
         If Me.WindowState = FormWindowState.Minimized Then
             ' Mirrors this form's minimize and restore onto sfondo.
             sfondo.WindowState = FormWindowState.Minimized
