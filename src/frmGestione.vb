@@ -89,12 +89,10 @@ Public Class frmGestione
 
     End Sub
 
-    Private Sub btnSpostaInArchivio_Click(sender As Object, e As EventArgs) Handles btnSpostaInArchivio.Click
-
-        If cbNomi.SelectedIndex < 0 Then Exit Sub
-
-        Dim sFile As String
-
+    ''' <summary>
+    ''' Creates the archive folder when it is missing. False, after a message, when it can't be made.
+    ''' </summary>
+    Private Function CreaArchivio() As Boolean
         If (Not IO.Directory.Exists(CartellaArchivio)) Then
             Try
                 IO.Directory.CreateDirectory(CartellaArchivio)
@@ -102,9 +100,19 @@ Public Class frmGestione
             Catch ex As Exception
                 MsgBox("Problemi nella creazione della cartella Archivio", MsgBoxStyle.Critical)
 
-                Exit Sub
+                Return False
             End Try
         End If
+        Return True
+    End Function
+
+    Private Sub btnSpostaInArchivio_Click(sender As Object, e As EventArgs) Handles btnSpostaInArchivio.Click
+
+        If cbNomi.SelectedIndex < 0 Then Exit Sub
+
+        Dim sFile As String
+
+        If Not CreaArchivio() Then Exit Sub
 
         Dim Z As Integer = 0
 
@@ -192,14 +200,7 @@ Public Class frmGestione
     Private Sub btnArchivio_Click(sender As Object, e As EventArgs) Handles btnArchivio.Click
 
         If blnDati Then
-            If (Not IO.Directory.Exists(CartellaArchivio)) Then
-                Try
-                    IO.Directory.CreateDirectory(CartellaArchivio)
-                Catch ex As Exception
-                    MsgBox("Problemi nella creazione della cartella Archivio", MsgBoxStyle.Critical)
-                    Exit Sub
-                End Try
-            End If
+            If Not CreaArchivio() Then Exit Sub
             btnArchivio.Text = "Torna ai Dati"
             btnSpostaInArchivio.Text = "Sposta in Dati"
             Label1.Text = "Project 4s - Gestione Archivio"
