@@ -365,7 +365,7 @@ Public Class frmEsercizioTipoRV
     Public Function sistemato(ByVal t As String) As String
         ' Spaces before punctuation are removed first and a single space is then added after each
         ' mark, so "Ciao ,mondo !" becomes "Ciao, mondo! ". Runs of up to four spaces end as one.
-        ' Line breaks are dropped without adding a space, so the words on either side of one join.
+        ' A line break becomes a space, so the words on either side of one stay apart.
         t = t.Replace(" .", ".")
         t = t.Replace(" ?", "?")
         t = t.Replace(" !", "!")
@@ -382,7 +382,7 @@ Public Class frmEsercizioTipoRV
         t = t.Replace(":", ": ")
         t = t.Replace("   ", " ")
         t = t.Replace("  ", " ")
-        t = t.Replace(Chr(10), "")
+        t = t.Replace(Chr(10), " ")
         t = t.Replace(Chr(13), "")
         Return t
     End Function
@@ -603,12 +603,12 @@ Public Class frmEsercizioTipoRV
         Dim L As Integer = 0
 
         For i = 0 To lines2.Count - 1      ' array delle differenze
-            ' y and z are 1-based InStr starts that advance by word length only. pos1 and pos2 are
-            ' therefore 1-based too, hence the - 1 when selecting.
+            ' y and z are 1-based InStr starts, each just past the word found before. pos1 and
+            ' pos2 are therefore 1-based too, hence the - 1 when selecting.
             pos2(i) = InStr(y, RTB.Text, lines2(i))    'trova l'indice
-            y = y + Len(lines2(i))
+            y = pos2(i) + Len(lines2(i))
             pos1(i) = InStr(z, txtCorretto, lines1(i))
-            z = z + Len(lines1(i))
+            z = pos1(i) + Len(lines1(i))
         Next
 
         For i = 0 To lines2.Count - 1
@@ -1285,8 +1285,8 @@ Public Class frmEsercizioTipoRV
                 Next
             End If
             ' Changing the loop variable re-examines the slot that just received a shifted entry.
-            ' The l < NErrori guard stops it looping on blank slots at the end.
-            If errata(l) = "" And l < NErrori Then l = l - 1
+            ' Past slot NErrori - i only blank slots remain, so the guard stops there.
+            If errata(l) = "" And l <= NErrori - i Then l = l - 1
         Next
 
         NErrori = NErrori - i         'riduci perchè si sono corrette delle parole

@@ -54,6 +54,8 @@ Public Class RevisioneTests
             Sostituisci(f, giusta)
         Next
         Assert.Equal(T1(3), f.RTB.Text)
+        ' A line break put between two words keeps them apart.
+        f.RTB.Text = T1(3).Replace("sonno il", "sonno" & vbLf & "il")
         ConMessaggi(Sub() f.btnControlla.PerformClick())
         Assert.Empty(Messaggi)
         Assert.Equal("A", Mid(OB(5), 11, 1))
@@ -98,6 +100,22 @@ Public Class RevisioneTests
     End Sub
 
     <Fact>
+    Public Sub Sottotipo2SenzaTentativiLaParolaCambiataSiVedeDoveSta()
+        Dim f = Apri(4)
+        ' The last "squola" is left, and the "a" after "vado", which holds an "a" too, is changed.
+        f.RTB.Text = T1(2).Replace("mia squola", "mia scuola").Replace("nostra squola", "nostra scuola").Replace("vado a piedi", "vado al piedi")
+        ConMessaggi(Sub()
+                        For k As Integer = 1 To MaxTentativi
+                            f.btnControlla.PerformClick()
+                        Next
+                    End Sub)
+        Assert.Equal("Riguarda le sostituzioni!", Messaggi(0))
+        f.RTB.Select(f.RTB.Text.IndexOf("vado a ") + 5, 1)
+        Assert.Equal(Color.LightBlue, SfondoSelezione(f.RTB))
+        f.Close()
+    End Sub
+
+    <Fact>
     Public Sub Sottotipo0TestoAccorciatoAllaFineNonPassa()
         Dim f = Apri(16)
         f.RTB.Text = T1(3).Replace(" e i negozi", "")
@@ -126,6 +144,10 @@ Public Class RevisioneTests
         f.Ortografia()
         Assert.Equal({"citta"}, f.lbErrate.Items.Cast(Of String)())
         Assert.Equal("città", f.lbSuggerimenti.Items(0))
+        ' The last two words reported stand inside longer ones, so they are dropped.
+        f.RTB.Text = "-- La citta ha 2gattii e 3canii."
+        f.Ortografia()
+        Assert.Equal({"citta"}, f.lbErrate.Items.Cast(Of String)())
         f.Close()
     End Sub
 
