@@ -342,6 +342,10 @@ Public Class frmEsercizioTipo10
             End If
             OldDest = 0
         Else
+            ' A slot still holding the picture is freed too, when it was grabbed outside that slot.
+            For k As Integer = 1 To 6
+                If lab(k).Tag = et Then lab(k).BackColor = r : lab(k).Tag = "0"
+            Next
             Select Case Dest
                 Case 1 : Label1a.BackColor = v : Label1a.Tag = et
                 Case 2 : Label2a.BackColor = v : Label2a.Tag = et

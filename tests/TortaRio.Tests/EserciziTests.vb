@@ -164,10 +164,11 @@ Public Class EserciziTests
         Dim f = CType(Mostra(New frmEsercizioTipo10), frmEsercizioTipo10)
         ConMessaggi(Sub()
                         ' P1 is dropped under heading a, then dragged by its far edge, outside that
-                        ' slot, under heading b: both slots now hold it, and P4 is never placed.
+                        ' slot, under heading b: the slot under a is free again, and P4 takes it.
                         Trascina(f.P1, f.Label1a.Right - 20, f.Label1a.Top + 5)
                         Trascina(f.P1, f.Label1b.Left + 10, f.Label1b.Top + 5, f.P1.Width - 5)
-                        Su(f.P2, f.Label2a) : Su(f.P3, f.Label3a) : Su(f.P5, f.Label2b) : Su(f.P6, f.Label3b)
+                        Assert.Equal("0", f.Label1a.Tag)
+                        Su(f.P4, f.Label1a) : Su(f.P2, f.Label2a) : Su(f.P3, f.Label3a) : Su(f.P5, f.Label2b) : Su(f.P6, f.Label3b)
                         f.btnControlla.PerformClick()
                         Assert.Equal("a", Mid(Salvato(), 2, 1))
                         For k As Integer = 2 To MaxTentativi
