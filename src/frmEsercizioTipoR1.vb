@@ -363,6 +363,7 @@ Public Class frmEsercizioTipoR1
     Private Function TestoEvidenziato() As String
         Dim I As Integer
         Dim TestoEvid As String = ""
+        Dim blnTrovato As Boolean = False
         I = 0
         interruzioni = 0
         inizio = 0
@@ -374,15 +375,15 @@ Public Class frmEsercizioTipoR1
             RTB.SelectionLength = 1
             If SfondoSelezione(RTB).R = 0 Then
                 TestoEvid += RTB.SelectedText
+                blnTrovato = True
             Else
-                If TestoEvid <> "" Then
-                    ' A highlighted run is closed by one space and counted in interruzioni, unless
-                    ' it already ends in a space. A run that reaches the end of the text is not
+                If blnTrovato Then
+                    ' A highlighted run is closed by one space, unless it already ends in a space,
+                    ' and counted in interruzioni. A run that reaches the end of the text is not
                     ' counted.
-                    If Mid(TestoEvid, Len(TestoEvid), 1) <> " " Then
-                        TestoEvid += " "
-                        interruzioni += 1
-                    End If
+                    If Mid(TestoEvid, Len(TestoEvid), 1) <> " " Then TestoEvid += " "
+                    interruzioni += 1
+                    blnTrovato = False
                 End If
             End If
 
@@ -759,7 +760,8 @@ Public Class frmEsercizioTipoR1
     End Sub
 
     Private Sub btnAnnullaEvidenzia_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnAnnullaCancellazione.Click
-        RTB.Rtf = tmpRTF
+        ' The box that the edit changed gets its saved text back.
+        If RTBx = 1 Then RTB.Rtf = tmpRTF Else RTB2.Rtf = tmpRTF
     End Sub
     Sub DisEvidenziaTutto()
         RTB.SelectAll()

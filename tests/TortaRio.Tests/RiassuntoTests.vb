@@ -108,6 +108,12 @@ Public Class RiassuntoTests
         ConMessaggi(Sub() f.btnControlla.PerformClick())
         Assert.Equal({"Mancano troppi elementi importanti: trovati solo 2 su 8"}, Messaggi)
         f.Close()
+        ' So does a part that ends with its space, once the words after it are taken off.
+        f = Apri(Of frmEsercizioTipoR1)(3, 12)
+        Evidenzia(f, "città indipendenti, chiamate", "chiamate", "le sue leggi, il suo", "il suo", "Atene e Sparta")
+        ConMessaggi(Sub() f.btnControlla.PerformClick())
+        Assert.Equal({"Mancano troppi elementi importanti: trovati solo 3 su 8"}, Messaggi)
+        f.Close()
     End Sub
 
     <Fact>
@@ -124,6 +130,14 @@ Public Class RiassuntoTests
         ' The highlight is still there, beside the answer.
         f.RTB.Select(f.RTB.Text.IndexOf("nacque la democrazia"), 20)
         Assert.NotEqual(SfondoRTB, SfondoSelezione(f.RTB))
+        ' A list made in the answer box and undone gives that box its text back.
+        Dim testo As String = f.RTB.Text, risposta As String = f.RTB2.Text
+        f.RTB2.Focus()
+        f.btnElenco.PerformClick()
+        Assert.NotEqual(risposta, f.RTB2.Text)
+        f.btnAnnullaCancellazione.PerformClick()
+        Assert.Equal(testo, f.RTB.Text)
+        Assert.Equal(risposta.TrimEnd(vbLf), f.RTB2.Text.TrimEnd(vbLf))
         f.Close()
     End Sub
 
